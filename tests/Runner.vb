@@ -15,6 +15,12 @@ Public Module Runner
                 Dim name As String = t.Name & "." & m.Name
                 If args.Length > 0 AndAlso Not args.Any(Function(a) name.Contains(a)) Then Continue For
                 Dim o As Object = Nothing
+                ' A test stuck in a modal loop would stop the whole run: after two minutes it fails it.
+                Dim watchdog As New Threading.Timer(Sub(x)
+                                                        Console.WriteLine("FAIL " & name & ": timed out")
+                                                        Console.WriteLine(passed & " passed, " & failed + 1 & " failed")
+                                                        Environment.Exit(1)
+                                                    End Sub, Nothing, 120000, Threading.Timeout.Infinite)
                 Try
                     o = Activator.CreateInstance(t)
                     m.Invoke(o, Nothing)
@@ -24,6 +30,7 @@ Public Module Runner
                     failed += 1
                     Console.WriteLine("FAIL " & name & ": " & If(ex.InnerException, ex).ToString())
                 Finally
+                    watchdog.Dispose()
                     If TypeOf o Is IDisposable Then CType(o, IDisposable).Dispose()
                 End Try
             Next

@@ -72,9 +72,9 @@ Public Class frmProgrammed
     ''' </summary>
     Private Sub addInsertForm(ByVal anno As Integer, ByVal page As TabPage)
         nProg.params.Add(New OleDbParameter("@lang", OleDbType.VarChar) With {.Value = If(lang, "")})
-        Dim voci_introiti As DataTable = nProg.query("SELECT TAB_voci_info.VOC_sottovoce, TAB_voci_info.VOC_estint, TAB_voci_info.VOC_descrizione FROM (TAB_voci INNER JOIN TAB_voci_info ON TAB_voci.VOC_codice = TAB_voci_info.VOC_codice) WHERE (TAB_voci_info.VOC_sottovoce <> 0) AND (TAB_voci_info.VOC_lang = @lang) AND (TAB_voci.VOC_tipo = 'I') ORDER BY TAB_voci_info.VOC_descrizione")
+        Dim voci_introiti As DataTable = nProg.query("SELECT TAB_voci_info.VOC_sottovoce, TAB_voci.VOC_estint, TAB_voci_info.VOC_descrizione FROM (TAB_voci INNER JOIN TAB_voci_info ON TAB_voci.VOC_codice = TAB_voci_info.VOC_codice) WHERE (TAB_voci_info.VOC_sottovoce <> 0) AND (TAB_voci_info.VOC_lang = @lang) AND (TAB_voci.VOC_tipo = 'I') ORDER BY TAB_voci_info.VOC_descrizione")
         nProg.params.Add(New OleDbParameter("@lang", OleDbType.VarChar) With {.Value = If(lang, "")})
-        Dim voci_esiti As DataTable = nProg.query("SELECT TAB_voci_info.VOC_sottovoce, TAB_voci_info.VOC_estint, TAB_voci_info.VOC_descrizione FROM (TAB_voci INNER JOIN TAB_voci_info ON TAB_voci.VOC_codice = TAB_voci_info.VOC_codice) WHERE (TAB_voci_info.VOC_sottovoce <> 0) AND (TAB_voci_info.VOC_lang = @lang) AND (TAB_voci.VOC_tipo = 'E') ORDER BY TAB_voci_info.VOC_descrizione")
+        Dim voci_esiti As DataTable = nProg.query("SELECT TAB_voci_info.VOC_sottovoce, TAB_voci.VOC_estint, TAB_voci_info.VOC_descrizione FROM (TAB_voci INNER JOIN TAB_voci_info ON TAB_voci.VOC_codice = TAB_voci_info.VOC_codice) WHERE (TAB_voci_info.VOC_sottovoce <> 0) AND (TAB_voci_info.VOC_lang = @lang) AND (TAB_voci.VOC_tipo = 'E') ORDER BY TAB_voci_info.VOC_descrizione")
 
         Dim adapterI As OleDbDataAdapter = nProg.getProgrammazioneAdapter(anno, "I")
         Dim adapterE As OleDbDataAdapter = nProg.getProgrammazioneAdapter(anno, "E")
@@ -158,8 +158,8 @@ Public Class frmProgrammed
         Dim dgvI As DataGridView = a2.Panel1.Controls(0).Controls(0)
         Dim dgvE As DataGridView = a2.Panel2.Controls(0).Controls(0)
 
-        updateGridOther(dgvI.DataSource, dgvI)
-        updateGridOther(dgvE.DataSource, dgvE)
+        updateGrid(dgvI.DataSource, dgvI)
+        updateGrid(dgvE.DataSource, dgvE)
     End Sub
 
     Private Sub DataGridView1_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs)
@@ -189,47 +189,6 @@ Public Class frmProgrammed
     End Sub
 
 
-    Private Sub updateGridOther(ByVal DT As DataTable, ByVal DataGridView1 As DataGridView)
-
-        If Not DT.GetChanges() Is Nothing Then
-
-
-            nProg.exec("BEGIN TRANSACTION ;")
-
-            For Each dr As DataRow In DT.Rows
-                Dim updateSql As String = ""
-                Select Case dr.RowState
-                    Case DataRowState.Modified
-                        updateSql = "UPDATE tblProgrammazione SET [anno] = @anno, [tipo] = @tipo, [voce] = @voce, [importo] = @importo WHERE [id] = @id ;"
-
-                        nProg.params.Add(New OleDbParameter("@anno", OleDbType.Integer) With {.Value = dr!anno})
-                        nProg.params.Add(New OleDbParameter("@tipo", OleDbType.VarChar) With {.Value = dr!tipo})
-                        ' A missing item is stored as code 0.
-                        nProg.params.Add(New OleDbParameter("@voce", OleDbType.Integer) With {.Value = IIf(IsDBNull(dr!voce), 0, dr!voce)})
-                        nProg.params.Add(New OleDbParameter("@importo", OleDbType.Double) With {.Value = dr!importo})
-                        nProg.params.Add(New OleDbParameter("@id", OleDbType.Integer) With {.Value = dr!id})
-                    Case DataRowState.Added
-                        ' id is left to the COUNTER column.
-                        updateSql = "INSERT INTO tblProgrammazione (anno, tipo, voce, importo) VALUES (@anno, @tipo, @voce, @importo); "
-
-                        nProg.params.Add(New OleDbParameter("@anno", OleDbType.Integer) With {.Value = dr!anno})
-                        nProg.params.Add(New OleDbParameter("@tipo", OleDbType.VarChar) With {.Value = dr!tipo})
-                        nProg.params.Add(New OleDbParameter("@voce", OleDbType.Integer) With {.Value = IIf(IsDBNull(dr!voce), 0, dr!voce)})
-                        nProg.params.Add(New OleDbParameter("@importo", OleDbType.Double) With {.Value = dr!importo})
-
-                    Case DataRowState.Deleted
-                        updateSql = "DELETE FROM tblProgrammazione WHERE [id]=@id ;"
-
-                        ' The current values of a deleted row cannot be read, so the key comes
-                        ' from its Original version.
-                        nProg.params.Add(New OleDbParameter("@id", OleDbType.Integer) With {.Value = dr("id", DataRowVersion.Original)})
-                End Select
-                If updateSql <> "" Then nProg.exec(updateSql)
-            Next
-
-            nProg.exec("COMMIT")
-        End If
-    End Sub
 
 
 End Class

@@ -37,9 +37,9 @@ Public Class frmRiConProg
 
         ' @lang is added before each query because query clears params.
         nProg.params.Add(New OleDbParameter("@lang", OleDbType.VarChar) With {.Value = If(lang, "")})
-        Dim voci_introiti As DataTable = nProg.query("SELECT TAB_voci_info.VOC_sottovoce, TAB_voci_info.VOC_estint, TAB_voci_info.VOC_descrizione FROM (TAB_voci INNER JOIN TAB_voci_info ON TAB_voci.VOC_codice = TAB_voci_info.VOC_codice) WHERE (TAB_voci_info.VOC_sottovoce <> 0) AND (TAB_voci_info.VOC_lang = @lang) AND (TAB_voci.VOC_tipo = 'I') ORDER BY TAB_voci_info.VOC_descrizione")
+        Dim voci_introiti As DataTable = nProg.query("SELECT TAB_voci_info.VOC_sottovoce, TAB_voci.VOC_estint, TAB_voci_info.VOC_descrizione FROM (TAB_voci INNER JOIN TAB_voci_info ON TAB_voci.VOC_codice = TAB_voci_info.VOC_codice) WHERE (TAB_voci_info.VOC_sottovoce <> 0) AND (TAB_voci_info.VOC_lang = @lang) AND (TAB_voci.VOC_tipo = 'I') ORDER BY TAB_voci_info.VOC_descrizione")
         nProg.params.Add(New OleDbParameter("@lang", OleDbType.VarChar) With {.Value = If(lang, "")})
-        Dim voci_esiti As DataTable = nProg.query("SELECT TAB_voci_info.VOC_sottovoce, TAB_voci_info.VOC_estint, TAB_voci_info.VOC_descrizione FROM (TAB_voci INNER JOIN TAB_voci_info ON TAB_voci.VOC_codice = TAB_voci_info.VOC_codice) WHERE (TAB_voci_info.VOC_sottovoce <> 0) AND (TAB_voci_info.VOC_lang = @lang) AND (TAB_voci.VOC_tipo = 'E') ORDER BY TAB_voci_info.VOC_descrizione")
+        Dim voci_esiti As DataTable = nProg.query("SELECT TAB_voci_info.VOC_sottovoce, TAB_voci.VOC_estint, TAB_voci_info.VOC_descrizione FROM (TAB_voci INNER JOIN TAB_voci_info ON TAB_voci.VOC_codice = TAB_voci_info.VOC_codice) WHERE (TAB_voci_info.VOC_sottovoce <> 0) AND (TAB_voci_info.VOC_lang = @lang) AND (TAB_voci.VOC_tipo = 'E') ORDER BY TAB_voci_info.VOC_descrizione")
 
         AddHandler ddi.EditingControlShowing, Sub(sender As Object, e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) dde_EditingControlShowing(sender, e, voci_introiti)
         AddHandler dde.EditingControlShowing, Sub(sender As Object, e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) dde_EditingControlShowing(sender, e, voci_esiti)

@@ -60,7 +60,7 @@ Public Class frmSaldoManuale
                         nSaldo.params.Add(New OleDbParameter("@importo", OleDbType.Double) With {.Value = r("Importo")})
                         nSaldo.params.Add(New OleDbParameter("@id", OleDbType.Integer) With {.Value = r("iID")})
                     Case DataRowState.Deleted
-                        updateSql = "DELETE FROM tblSaldo WHERE [iID] = @id ;"
+                        updateSql = "DELETE FROM tblSaldo WHERE [ID] = @id ;"
                         ' A deleted row gives its key only through the Original version.
                         nSaldo.params.Add(New OleDbParameter("@id", OleDbType.Integer) With {.Value = r("iID", DataRowVersion.Original)})
                 End Select

@@ -916,6 +916,15 @@ Namespace My.Resources
         End Property
 
         '''<summary>
+        '''  Looks up a localized string similar to Programmazione annuale.
+        '''</summary>
+        Friend ReadOnly Property frmProgrammed001() As String
+            Get
+                Return ResourceManager.GetString("frmProgrammed001", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
         '''  Looks up a localized string similar to Info.
         '''</summary>
         Friend ReadOnly Property frmRicerca001() As String
@@ -957,6 +966,24 @@ Namespace My.Resources
         Friend ReadOnly Property frmRicerca005() As String
             Get
                 Return ResourceManager.GetString("frmRicerca005", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Saldi mensili.
+        '''</summary>
+        Friend ReadOnly Property frmSaldoManuale001() As String
+            Get
+                Return ResourceManager.GetString("frmSaldoManuale001", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Salva.
+        '''</summary>
+        Friend ReadOnly Property frmSaldoManuale002() As String
+            Get
+                Return ResourceManager.GetString("frmSaldoManuale002", resourceCulture)
             End Get
         End Property
 

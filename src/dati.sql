@@ -1,6 +1,7 @@
 -- The data file as it stands before the program's own upgrade (Model.aggiornaDatiWork), written as
--- the Jet/OleDb stand-in (stubs/OleDb) stores it: a COUNTER is an INTEGER PRIMARY KEY, text
--- compares without regard to case. Make an empty data file with: sqlite3 dati.mdb < src/dati.sql
+-- the Jet/OleDb stand-in (stubs/OleDb) stores it: a COUNTER is an INTEGER PRIMARY KEY, a BYTE a
+-- TINYINT, and text compares without regard to case.
+-- Make an empty data file with: sqlite3 dati.mdb < src/dati.sql
 CREATE TABLE tbl_Giorni ([ID Giorni] INTEGER PRIMARY KEY, Mese SMALLINT, Anno INTEGER, Flag BIT);
 CREATE TABLE tbl_StatoDiCassa (
   [ID StatoCassa] INTEGER PRIMARY KEY, [ID Giorni] INTEGER, Descrizione1 VARCHAR(100) COLLATE NOCASE, Descrizione2 VARCHAR(100) COLLATE NOCASE,
@@ -24,8 +25,8 @@ CREATE TABLE tbl_Obbligazioni ([ID Obbligazioni] INTEGER PRIMARY KEY, [ID Giorni
   [Descrizione Avere] VARCHAR(100) COLLATE NOCASE, [Importo Avere] DOUBLE);
 CREATE TABLE tblSaldo (ID INTEGER PRIMARY KEY, Mese INTEGER, Anno INTEGER, Importo DOUBLE);
 CREATE TABLE Tab_introiti (INT_num INTEGER PRIMARY KEY, INT_data DATETIME,
-  INT_descrizione VARCHAR(100) COLLATE NOCASE, INT_codice BYTE, INT_importo DOUBLE, INT_importo2 DOUBLE,
+  INT_descrizione VARCHAR(100) COLLATE NOCASE, INT_codice TINYINT, INT_importo DOUBLE, INT_importo2 DOUBLE,
   num INTEGER, Dettaglio BIT, flag BIT);
 CREATE TABLE Tab_esiti (ESI_num INTEGER PRIMARY KEY, ESI_data DATETIME,
-  ESI_descrizione VARCHAR(100) COLLATE NOCASE, ESI_codice BYTE, ESI_importo DOUBLE, ESI_importo2 DOUBLE,
+  ESI_descrizione VARCHAR(100) COLLATE NOCASE, ESI_codice TINYINT, ESI_importo DOUBLE, ESI_importo2 DOUBLE,
   num INTEGER, Dettaglio BIT, flag BIT);

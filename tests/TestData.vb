@@ -33,6 +33,8 @@ Public Module TestData
         Using d As New Dialogs(DialogResult.Yes, casa), owner As New Form
             Dim m As New EasyCensus2.Model()
             m.aggiornaFileDati(owner)
+            ' Past the house file's question, any message is a failed step.
+            If d.Messages.Count > 1 Then Throw New Exception(String.Join(vbLf, d.Messages.Skip(1)))
         End Using
         Return file
     End Function

@@ -90,6 +90,8 @@ Namespace Global.System.Data.OleDb
 
             If Regex.IsMatch(sql, "^\s*(CREATE|ALTER)\s+TABLE\b", Opts) Then
                 sql = Regex.Replace(sql, "\bCOUNTER\b", "INTEGER", Opts)
+                ' SQLite's reader knows BYTE by this name only.
+                sql = Regex.Replace(sql, "\bBYTE\b", "TINYINT", Opts)
                 ' Jet compares text without regard to case.
                 sql = Regex.Replace(sql, "\b(VARCHAR|TEXT|CHAR)\b(\s*\(\d+\))?", "$0 COLLATE NOCASE", Opts)
             End If

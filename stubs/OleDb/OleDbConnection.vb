@@ -1,7 +1,7 @@
-' Stand-in for System.Data.OleDb.OleDbConnection and OleDbTransaction with the Jet 4.0 provider:
-' the data file named by the connection string's Data Source is a SQLite file, reached through
-' Mono.Data.Sqlite. Provider, Jet OLEDB:System database, Jet OLEDB:Database Password and the like
-' are accepted and have no effect.
+' Stand-in for System.Data.OleDb.OleDbConnection, OleDbTransaction and OleDbSchemaGuid with the
+' Jet 4.0 provider: the data file named by the connection string's Data Source is a SQLite file,
+' reached through Mono.Data.Sqlite. Provider, Jet OLEDB:System database, Jet OLEDB:Database
+' Password and the like are accepted and have no effect.
 Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
 
@@ -132,7 +132,7 @@ Namespace Global.System.Data.OleDb
                 Case "DOUBLE", "FLOAT" : Return OleDbType.Double
                 Case "INTEGER", "INT", "LONG", "COUNTER" : Return OleDbType.Integer
                 Case "SMALLINT", "SHORT" : Return OleDbType.SmallInt
-                Case "BYTE", "TINYINT" : Return OleDbType.UnsignedTinyInt
+                Case "TINYINT" : Return OleDbType.UnsignedTinyInt
                 Case "BIT" : Return OleDbType.Boolean
                 Case "DATETIME", "DATE" : Return OleDbType.Date
                 Case "CURRENCY", "MONEY" : Return OleDbType.Currency
@@ -140,6 +140,15 @@ Namespace Global.System.Data.OleDb
             Return OleDbType.WChar
         End Function
 
+    End Class
+
+    ''' <summary>
+    ''' The two schema rowsets the program asks for. Mono's own OleDbSchemaGuid leaves every field
+    ''' an empty Guid, so the two could not be told apart; these carry OLE DB's values.
+    ''' </summary>
+    Public NotInheritable Class OleDbSchemaGuid
+        Public Shared ReadOnly Tables As New Guid("c8b52229-5cf3-11ce-ade5-00aa0044773d")
+        Public Shared ReadOnly Columns As New Guid("c8b52214-5cf3-11ce-ade5-00aa0044773d")
     End Class
 
     Public Class OleDbTransaction

@@ -69,8 +69,8 @@ Namespace Global.System.Data.OleDb
 
         ''' <summary>
         ''' The statement-level part: DELETE *, TOP n, SELECT INTO, ALTER TABLE ADD of several
-        ''' columns and ALTER COLUMN, TRANSFORM ... PIVOT, and Jet's DDL types. The two last but
-        ''' one read the data file through c, whose parameters are already bound.
+        ''' columns and ALTER COLUMN, TRANSFORM ... PIVOT, and Jet's DDL types. ALTER COLUMN and
+        ''' TRANSFORM read the data file through c, whose parameters are already bound.
         ''' </summary>
         Friend Function Rewrite(sql As String, c As SqliteCommand) As String
             sql = Regex.Replace(sql, "^\s*DELETE\s+\*\s+FROM\b", "DELETE FROM", Opts)

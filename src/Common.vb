@@ -39,11 +39,11 @@ Public Class Common
     End Sub
 
     ''' <summary>
-    ''' Fits the grid to its container. modifica lets the user edit and delete rows, aggiungi add
-    ''' them.
+    ''' Docks the grid at the top of its container (frmRiConProg's are in flow panels, where Fill
+    ''' shrinks a grid to nothing). modifica lets the user edit and delete rows, aggiungi add them.
     ''' </summary>
     Public Shared Sub tailorDataGrid(ByVal dgv As DataGridView, ByVal modifica As Boolean, Optional ByVal aggiungi As Boolean = False)
-        dgv.Dock = DockStyle.Fill
+        dgv.Dock = DockStyle.Top
         dgv.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         dgv.ReadOnly = Not modifica
         dgv.AllowUserToDeleteRows = modifica
@@ -92,8 +92,9 @@ Module Funzioni
     ''' </summary>
     Private Function DaDettagLi(ByVal anno As Integer, ByVal tipo As String) As DataGridView
         Dim db As New Model
-        Dim dt As New DataTable
-        db.getProgrammazioneAdapter(anno, tipo).Fill(dt)
+        Dim ds As New DataSet
+        db.getProgrammazioneAdapter(anno, tipo).Fill(ds)
+        Dim dt As DataTable = ds.Tables(0)
         dt.Columns("anno").DefaultValue = anno
         dt.Columns("tipo").DefaultValue = tipo
         Return Common.GroupingGridItem(dt)

@@ -95,7 +95,7 @@ Public Class frmProgrammed
         dgvE = Common.GroupingGridItem(dtE)
 
         Dim btnSave As New Button
-        btnSave.Anchor = AnchorStyles.Right
+        btnSave.Dock = DockStyle.Bottom
         btnSave.Text = "Salva tutto"
         AddHandler btnSave.Click, AddressOf btnSave_Click
 

@@ -1,0 +1,84 @@
+''' <summary>
+''' frmSaldoManuale, frmRiConProg and frmProgrammed on an upgraded data file.
+''' </summary>
+Public Class OrphanFormsTests
+
+    ''' <summary>
+    ''' Types value into the cell as a user does, then moves to another row, which commits the row.
+    ''' </summary>
+    Private Sub Edit(g As DataGridView, row As Integer, col As String, value As String, nextRow As Integer)
+        g.CurrentCell = g.Rows(row).Cells(col)
+        g.BeginEdit(True)
+        g.EditingControl.Text = value
+        g.EndEdit()
+        g.CurrentCell = g.Rows(nextRow).Cells(col)
+    End Sub
+
+    <Test>
+    Public Sub SaldoManuale_EditedBalanceIsCarriedByTheNextClosing()
+        TestData.UpgradedDataFile()
+        Dim m As New EasyCensus2.Model()
+        m.exec("INSERT INTO tbl_Giorni ([ID Giorni], Mese, Anno, Flag) VALUES (1, 1, 2016, false)")
+        m.exec("INSERT INTO tbl_Giorni ([ID Giorni], Mese, Anno, Flag) VALUES (2, 2, 2016, false)")
+        m.exec("INSERT INTO tbl_StatoDiCassa ([ID Giorni], Importo1) VALUES (1, 1000)")
+        m.exec("INSERT INTO tbl_StatoDiCassa ([ID Giorni], Importo1) VALUES (2, 1400)")
+        m.insertDati("I", New Date(2016, 1, 10), 1000, "Gennaio", 61)
+        m.insertDati("I", New Date(2016, 2, 10), 300, "Febbraio", 61)
+        m.insertDati("E", New Date(2016, 2, 11), 100, "Febbraio", 12)
+        Using d As New Dialogs()
+            ' January closed twice: two balance rows of 1000.
+            Assert.IsTrue(m.chiudereCassa(2016, 1))
+            Assert.IsTrue(m.chiudereCassa(2016, 1))
+            Dim f As New EasyCensus2.frmSaldoManuale
+            f.Show()
+            Dim g As DataGridView = f.pnlMain.Controls(0)
+            Assert.AreEqual(2, g.Rows.Count)
+            ' February balances only on a carried 1200: 300 - 100 + 1200 = 1400.
+            Edit(g, 0, "Importo", "1200", 1)
+            ' The user selects the second row and presses Delete.
+            g.Rows(1).Selected = True
+            GetType(DataGridView).GetMethod("ProcessDeleteKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(g, {Keys.Delete})
+            f.btnSave.PerformClick()
+            Assert.AreEqual("1 2016 1200", String.Join("|", m.query("SELECT Mese, Anno, Importo FROM tblSaldo").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))))
+            Assert.IsTrue(m.chiudereCassa(2016, 2), String.Join(vbLf, d.Messages))
+            Assert.AreEqual(1400, m.query("SELECT Importo FROM tblSaldo WHERE Mese = 2").Rows(0)(0))
+            Assert.AreEqual(3, d.Messages.Count, String.Join(vbLf, d.Messages))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub RiConProg_SavesAChangedPlannedAmount()
+        TestData.UpgradedDataFile()
+        Dim m As New EasyCensus2.Model()
+        m.exec("INSERT INTO tblProgrammazione (anno, tipo, voce, importo) VALUES (2016, 'I', 60, 500)")
+        m.exec("INSERT INTO tblProgrammazione (anno, tipo, voce, importo) VALUES (2016, 'I', 61, 200)")
+        m.exec("INSERT INTO tblProgrammazione (anno, tipo, voce, importo) VALUES (2016, 'E', 12, 300)")
+        Using d As New Dialogs()
+            Dim f As New EasyCensus2.frmRiConProg
+            f.Show()
+            Dim sp As SplitContainer = f.pnlMain.Controls(1)
+            Dim g As DataGridView = sp.Panel1.Controls(0).Controls(0)
+            Edit(g, 0, "importo", "750", 1)
+            CType(f.pnlMain.Controls(0), Button).PerformClick()
+            Assert.AreEqual(0, d.Messages.Count, String.Join(vbLf, d.Messages))
+        End Using
+        Dim dt As DataTable = m.query("SELECT anno, tipo, voce, importo FROM tblProgrammazione ORDER BY id")
+        Assert.AreEqual("2016 I 60 750|2016 I 61 200|2016 E 12 300", String.Join("|", dt.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))))
+    End Sub
+
+    <Test>
+    Public Sub Programmed_ShowsOneTabPerPlannedYear()
+        TestData.UpgradedDataFile()
+        Dim m As New EasyCensus2.Model()
+        m.exec("INSERT INTO tblProgrammazione (anno, tipo, voce, importo) VALUES (2016, 'I', 60, 500)")
+        m.exec("INSERT INTO tblProgrammazione (anno, tipo, voce, importo) VALUES (2015, 'E', 12, 300)")
+        m.exec("INSERT INTO tblProgrammazione (anno, tipo, voce, importo) VALUES (2016, 'E', 13, 100)")
+        Using d As New Dialogs()
+            Dim f As New EasyCensus2.frmProgrammed
+            f.Show()
+            Assert.AreEqual("2015 2016", String.Join(" ", f.TabControl1.TabPages.Cast(Of TabPage).Select(Function(p) p.Text)))
+            Assert.AreEqual(0, d.Messages.Count, String.Join(vbLf, d.Messages))
+        End Using
+    End Sub
+
+End Class

@@ -165,7 +165,7 @@ Public Class frmNuovaCassa
             End If
             mass.exec(sqlInsert)
             'Aggiorno il binding source della cassa
-            frmCassa.setBindingPosition(idgiorni)
+            CType(Application.OpenForms("frmCassa"), frmCassa).setBindingPosition(idgiorni)
 
             'Ora dobbiamo dire al Model che creare una nuova scheda cassa vuota, oppure che si deve basare
             'sulla scheda cassa precedente
@@ -270,7 +270,7 @@ Public Class frmNuovaCassa
             cmbAnno.Items.Add(i)
         Next
         cmbAnno.Text = Date.Today.Year
-        cmbMese.SelectedValue = Date.Today.Month
+        cmbMese.SelectedValue = CStr(Date.Today.Month)
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click

@@ -66,11 +66,13 @@ Public Class frmCassa
         ' Creazione Stile Numerico a destra con decimali
         Dim styleCurrencyDX As New DataGridViewCellStyle()
         With styleCurrencyDX
-            .Padding = New Padding(5)
             .Alignment = DataGridViewContentAlignment.MiddleRight
             .Format = "N2"
         End With
 
+        ' The line's own column name tells the user which line it is (accounts, Titoli, Liquido...).
+        Dim colvoce As New DataGridViewTextBoxColumn With {.Name = "voce", .DataPropertyName = "Voce", .HeaderText = "", .ReadOnly = True,
+            .AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill, .FillWeight = 20}
         Dim coldescrizione As New DataGridViewTextBoxColumn With {.Name = "descrizione", .DataPropertyName = "Descrizione",
             .HeaderText = My.Resources.Descrizione, .AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill, .FillWeight = 50}
         Dim colcc As New DataGridViewTextBoxColumn With {.Name = "cc", .DataPropertyName = "CC",
@@ -78,7 +80,7 @@ Public Class frmCassa
         Dim colimporto As New DataGridViewTextBoxColumn With {.Name = "importo", .DataPropertyName = "Importo",
             .HeaderText = My.Resources.Importo, .AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill, .FillWeight = 25,
             .DefaultCellStyle = styleCurrencyDX}
-        dgvDati.Columns.AddRange(coldescrizione, colcc, colimporto)
+        dgvDati.Columns.AddRange(colvoce, coldescrizione, colcc, colimporto)
 
         fillDataGrid()
         AddHandler bsGiorni.CurrentItemChanged, AddressOf fillDataGrid
@@ -96,6 +98,7 @@ Public Class frmCassa
     Private Sub fillDataGrid()
         ' One grid line per description of the current month's statement
         dtRighe = New DataTable("righe")
+        dtRighe.Columns.Add("Voce", GetType(String))
         dtRighe.Columns.Add("Descrizione", GetType(String))
         dtRighe.Columns.Add("CC", GetType(String))
         ' An emptied or non-numeric amount is refused through DataError.
@@ -114,7 +117,7 @@ Public Class frmCassa
             If Not IsDBNull(idCassa) Then
                 Dim r As DataRow = dt.Rows(0)
                 For i As Integer = 0 To righe.GetUpperBound(0)
-                    dtRighe.Rows.Add(r(righe(i, 0)), If(righe(i, 1) = "", DBNull.Value, r("cc" & righe(i, 1))),
+                    dtRighe.Rows.Add(righe(i, 0), r(righe(i, 0)), If(righe(i, 1) = "", DBNull.Value, r("cc" & righe(i, 1))),
                                      If(IsDBNull(r(righe(i, 2))), 0, r(righe(i, 2))))
                 Next
                 chiusa = dbc.cassaChiusa(anno, mese)

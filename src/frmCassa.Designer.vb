@@ -30,6 +30,7 @@ Partial Class frmCassa
         Me.btnSalva = New System.Windows.Forms.Button()
         Me.btnNuovaCassa = New System.Windows.Forms.Button()
         Me.btnChiudiCassa = New System.Windows.Forms.Button()
+        Me.btnSaldoManuale = New System.Windows.Forms.Button()
         Me.bnvDati = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel()
         Me.BindingNavigatorMoveFirstItem = New System.Windows.Forms.ToolStripButton()
@@ -109,6 +110,15 @@ Partial Class frmCassa
         Me.btnChiudiCassa.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         Me.btnChiudiCassa.UseVisualStyleBackColor = True
         '
+        'btnSaldoManuale
+        '
+        Me.btnSaldoManuale.AutoSize = True
+        Me.btnSaldoManuale.Image = My.Resources.Resources.lock_edit
+        Me.btnSaldoManuale.Name = "btnSaldoManuale"
+        Me.btnSaldoManuale.Text = "Saldi"
+        Me.btnSaldoManuale.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.btnSaldoManuale.UseVisualStyleBackColor = True
+        '
         'bnvDati
         '
         Me.bnvDati.AddNewItem = Nothing
@@ -177,6 +187,7 @@ Partial Class frmCassa
         Me.FlowLayoutPanel1.Controls.Add(Me.btnSalva)
         Me.FlowLayoutPanel1.Controls.Add(Me.btnNuovaCassa)
         Me.FlowLayoutPanel1.Controls.Add(Me.btnChiudiCassa)
+        Me.FlowLayoutPanel1.Controls.Add(Me.btnSaldoManuale)
         Me.FlowLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
         '
@@ -231,6 +242,7 @@ Partial Class frmCassa
     Friend WithEvents btnSalva As System.Windows.Forms.Button
     Friend WithEvents btnNuovaCassa As System.Windows.Forms.Button
     Friend WithEvents btnChiudiCassa As System.Windows.Forms.Button
+    Friend WithEvents btnSaldoManuale As System.Windows.Forms.Button
     Friend WithEvents bnvDati As System.Windows.Forms.BindingNavigator
     Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
     Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton

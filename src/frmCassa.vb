@@ -169,6 +169,13 @@ Public Class frmCassa
         End If
     End Sub
 
+    Private Sub btnSaldoManuale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaldoManuale.Click
+        ' frmSaldoManuale only hides when closed, so the instance already made is shown again.
+        Dim f As Form = If(Application.OpenForms("frmSaldoManuale"), New frmSaldoManuale With {.Name = "frmSaldoManuale", .MdiParent = Me.MdiParent})
+        f.Show()
+        f.Activate()
+    End Sub
+
     Private Sub updateTotal()
         ' Totale dello stato di cassa salvato
         Dim tot As Double = 0

@@ -25,12 +25,15 @@ Public Class OrphanFormsTests
         m.insertDati("I", New Date(2016, 1, 10), 1000, "Gennaio", 61)
         m.insertDati("I", New Date(2016, 2, 10), 300, "Febbraio", 61)
         m.insertDati("E", New Date(2016, 2, 11), 100, "Febbraio", 12)
-        Using d As New Dialogs()
+        Using d As New Dialogs(), parent As New Form With {.IsMdiContainer = True}
             ' January closed twice: two balance rows of 1000.
             Assert.IsTrue(m.chiudereCassa(2016, 1))
             Assert.IsTrue(m.chiudereCassa(2016, 1))
-            Dim f As New EasyCensus2.frmSaldoManuale
-            f.Show()
+            parent.Show()
+            Dim c As New EasyCensus2.frmCassa With {.Name = "frmCassa", .MdiParent = parent}
+            c.Show()
+            c.btnSaldoManuale.PerformClick()
+            Dim f As EasyCensus2.frmSaldoManuale = Application.OpenForms("frmSaldoManuale")
             Dim g As DataGridView = f.pnlMain.Controls(0)
             Assert.AreEqual(2, g.Rows.Count)
             ' February balances only on a carried 1200: 300 - 100 + 1200 = 1400.
@@ -40,7 +43,8 @@ Public Class OrphanFormsTests
             GetType(DataGridView).GetMethod("ProcessDeleteKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(g, {Keys.Delete})
             f.btnSave.PerformClick()
             Assert.AreEqual("1 2016 1200", String.Join("|", m.query("SELECT Mese, Anno, Importo FROM tblSaldo").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))))
-            Assert.IsTrue(m.chiudereCassa(2016, 2), String.Join(vbLf, d.Messages))
+            ' frmCassa shows the last month made, February.
+            c.btnChiudiCassa.PerformClick()
             Assert.AreEqual(1400, m.query("SELECT Importo FROM tblSaldo WHERE Mese = 2").Rows(0)(0))
             Assert.AreEqual(3, d.Messages.Count, String.Join(vbLf, d.Messages))
         End Using

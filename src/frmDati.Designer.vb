@@ -23,7 +23,6 @@ Partial Class frmDati
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Me.FlowLayoutPanel1 = New System.Windows.Forms.FlowLayoutPanel()
         Me.btnClose = New System.Windows.Forms.Button()
         Me.dtpMese = New System.Windows.Forms.DateTimePicker()
@@ -101,8 +100,6 @@ Partial Class frmDati
         '
         'dgvDati
         '
-        DataGridViewCellStyle1.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.dgvDati.DefaultCellStyle = DataGridViewCellStyle1
         Me.dgvDati.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvDati.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dgvDati.MultiSelect = False

@@ -97,8 +97,8 @@ Public Class CassaTests
             Assert.AreEqual("Cassa", r("Descrizione1"))
             Assert.AreEqual("123", r("cc1"))
             Assert.AreEqual({200, 5, 50, 7, 9, 30}, {r("Importo1"), r("Importo13F"), r("Importo13"), r("Importo16B"), r("Importo19D"), r("Importo20")})
-            Assert.AreEqual(FormatNumber(m.totCassa(2024, 3), 2, , , TriState.True), c.ttotale.Text)
-            Assert.AreNotEqual(FormatNumber(0, 2, , , TriState.True), c.ttotale.Text)
+            ' 200 + 5 + 50 + 7 + 9 - 30: every line counts in the total.
+            Assert.AreEqual(FormatNumber(241, 2, , , TriState.True), c.ttotale.Text)
         End Using
     End Sub
 

@@ -1,7 +1,7 @@
 ''' <summary>
-''' The notes of tblNote, newest first, that frmStampa's cmbNotes offers to the reports. A row is
-''' written when the user leaves it: a new one as an INSERT, an edited one as an UPDATE. A deleted
-''' row is deleted from the file once the user confirms.
+''' The notes of tblNote, newest first, that frmStampa's cmbNotes offers to the reports. Notes
+''' added or edited are written when the dialog closes; a deleted note is deleted from the file at
+''' once, when the user confirms.
 ''' </summary>
 Public Class frmNotes
     Private WithEvents notes As New DataTable
@@ -38,36 +38,46 @@ Public Class frmNotes
         bnvNotes.BindingSource = bs
     End Sub
 
-    Private Sub dgvNotes_RowValidated(sender As Object, e As DataGridViewCellEventArgs) Handles dgvNotes.RowValidated
-        ' GetChanges returns Nothing when no row changed, so leaving an untouched row writes nothing.
-        If notes.GetChanges Is Nothing Then Exit Sub
+    ''' <summary>
+    ''' Writes the notes added or edited since the dialog opened, when it closes.
+    ''' </summary>
+    Private Sub frmNotes_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        ' The cell and row being edited are committed first, so the last typing is written too.
+        dgvNotes.EndEdit()
+        bs.EndEdit()
 
-        ' OleDb binds parameters by position: the Add order follows the placeholders.
-        Dim par As New OleDb.OleDbParameter("@pNote", OleDb.OleDbType.VarChar)
-        par.Value = dgvNotes.Rows(e.RowIndex).Cells("note").Value
-        db.params.Add(par)
-        par = New OleDb.OleDbParameter("@pData", OleDb.OleDbType.Date)
-        par.Value = dgvNotes.Rows(e.RowIndex).Cells("data").Value
-        db.params.Add(par)
-        par = New OleDb.OleDbParameter("@pID", OleDb.OleDbType.Integer)
-        db.params.Add(par)
+        ' Select returns a copy of the rows, so a row that RejectChanges removes does not disturb
+        ' the loop.
+        For Each r As DataRow In notes.Select()
+            If r.RowState <> DataRowState.Added AndAlso r.RowState <> DataRowState.Modified Then Continue For
 
-        If IsDBNull(dgvNotes.Rows(e.RowIndex).Cells("id").Value) Then
-            ' tblNote.ID is a plain INTEGER key, so a new note takes the next number itself.
-            Dim maxId As Object = notes.Compute("MAX(ID)", "")
-            par.Value = If(IsDBNull(maxId), 0, maxId) + 1
-            db.exec("INSERT INTO tblNote ([Note], [data], ID) VALUES (@pNote, @pData, @pID)")
-            If db.ex = "" Then dgvNotes.Rows(e.RowIndex).Cells("id").Value = par.Value
-        Else
-            par.Value = dgvNotes.Rows(e.RowIndex).Cells("id").Value
-            db.exec("UPDATE tblNote SET [Note] = @pNote, [data] = @pData WHERE ID = @pID")
-        End If
+            ' OleDb binds parameters by position: the Add order follows the placeholders.
+            Dim par As New OleDb.OleDbParameter("@pNote", OleDb.OleDbType.VarChar)
+            par.Value = r("Note")
+            db.params.Add(par)
+            par = New OleDb.OleDbParameter("@pData", OleDb.OleDbType.Date)
+            par.Value = r("data")
+            db.params.Add(par)
+            par = New OleDb.OleDbParameter("@pID", OleDb.OleDbType.Integer)
+            db.params.Add(par)
 
-        If db.ex = "" Then
-            notes.AcceptChanges()
-        Else
-            notes.RejectChanges()
-        End If
+            If r.RowState = DataRowState.Added Then
+                ' tblNote.ID is a plain INTEGER key, so a new note takes the next number itself.
+                Dim maxId As Object = notes.Compute("MAX(ID)", "")
+                r("ID") = If(IsDBNull(maxId), 0, maxId) + 1
+                par.Value = r("ID")
+                db.exec("INSERT INTO tblNote ([Note], [data], ID) VALUES (@pNote, @pData, @pID)")
+            Else
+                par.Value = r("ID")
+                db.exec("UPDATE tblNote SET [Note] = @pNote, [data] = @pData WHERE ID = @pID")
+            End If
+
+            If db.ex = "" Then
+                r.AcceptChanges()
+            Else
+                r.RejectChanges()
+            End If
+        Next
     End Sub
 
     Private Sub notes_RowDeleted(sender As Object, e As DataRowChangeEventArgs) Handles notes.RowDeleted

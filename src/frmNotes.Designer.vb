@@ -35,10 +35,10 @@ Partial Class frmNotes
         '
         'dgvNotes
         '
+        Me.dgvNotes.AllowUserToAddRows = False
         Me.dgvNotes.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.dgvNotes.AllowUserToAddRows = False
         Me.dgvNotes.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvNotes.Location = New System.Drawing.Point(12, 34)
         Me.dgvNotes.MultiSelect = False

@@ -45,6 +45,8 @@ Partial Class frmProgrammazione
         Me.dgvEsiti = New DataGridViewEnterToTab()
         Me.btnNewYear = New System.Windows.Forms.Button()
         Me.btnDelete = New System.Windows.Forms.Button()
+        Me.btnProgrammed = New System.Windows.Forms.Button()
+        Me.btnRiConProg = New System.Windows.Forms.Button()
         Me.FlowLayoutPanel1.SuspendLayout()
         Me.TableLayoutPanel1.SuspendLayout()
         Me.tabDati.SuspendLayout()
@@ -87,6 +89,8 @@ Partial Class frmProgrammazione
         Me.FlowLayoutPanel1.Controls.Add(Me.btnDelete)
         Me.FlowLayoutPanel1.Controls.Add(Me.btnNewYear)
         Me.FlowLayoutPanel1.Controls.Add(Me.btnPrint)
+        Me.FlowLayoutPanel1.Controls.Add(Me.btnProgrammed)
+        Me.FlowLayoutPanel1.Controls.Add(Me.btnRiConProg)
         Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
         '
         'Label1
@@ -209,6 +213,20 @@ Partial Class frmProgrammazione
         Me.btnDelete.Name = "btnDelete"
         Me.btnDelete.UseVisualStyleBackColor = True
         '
+        'btnProgrammed
+        '
+        resources.ApplyResources(Me.btnProgrammed, "btnProgrammed")
+        Me.btnProgrammed.Image = My.Resources.application_form_magnify
+        Me.btnProgrammed.Name = "btnProgrammed"
+        Me.btnProgrammed.UseVisualStyleBackColor = True
+        '
+        'btnRiConProg
+        '
+        resources.ApplyResources(Me.btnRiConProg, "btnRiConProg")
+        Me.btnRiConProg.Image = My.Resources.application_form_edit
+        Me.btnRiConProg.Name = "btnRiConProg"
+        Me.btnRiConProg.UseVisualStyleBackColor = True
+        '
         'frmProgrammazione
         '
         resources.ApplyResources(Me, "$this")
@@ -254,4 +272,6 @@ Partial Class frmProgrammazione
     Friend WithEvents TableLayoutPanel4 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents btnDelete As System.Windows.Forms.Button
     Friend WithEvents btnNewYear As System.Windows.Forms.Button
+    Friend WithEvents btnProgrammed As System.Windows.Forms.Button
+    Friend WithEvents btnRiConProg As System.Windows.Forms.Button
 End Class

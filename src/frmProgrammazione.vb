@@ -460,4 +460,16 @@ Public Class frmProgrammazione
             grd.Rows.Remove(row)
         Next
     End Sub
+
+    Private Sub btnProgrammed_Click(sender As Object, e As EventArgs) Handles btnProgrammed.Click
+        ' frmProgrammed only hides when closed, so the instance already made is shown again.
+        Dim f As Form = If(Application.OpenForms("frmProgrammed"), New frmProgrammed With {.Name = "frmProgrammed", .MdiParent = Me.MdiParent})
+        f.Show()
+        f.Activate()
+    End Sub
+
+    Private Sub btnRiConProg_Click(sender As Object, e As EventArgs) Handles btnRiConProg.Click
+        Dim f As New frmRiConProg With {.MdiParent = Me.MdiParent}
+        f.Show()
+    End Sub
 End Class

@@ -14,6 +14,16 @@ Public Class OrphanFormsTests
         g.CurrentCell = g.Rows(nextRow).Cells(col)
     End Sub
 
+    ''' <summary>
+    ''' frmProgrammazione opened as frmHome opens it (an MDI child named frmProgrammazione).
+    ''' </summary>
+    Private Function apriProgrammazione(parent As Form) As EasyCensus2.frmProgrammazione
+        parent.Show()
+        Dim p As New EasyCensus2.frmProgrammazione With {.Name = "frmProgrammazione", .MdiParent = parent}
+        p.Show()
+        Return p
+    End Function
+
     <Test>
     Public Sub SaldoManuale_EditedBalanceIsCarriedByTheNextClosing()
         TestData.UpgradedDataFile()
@@ -57,9 +67,9 @@ Public Class OrphanFormsTests
         m.exec("INSERT INTO tblProgrammazione (anno, tipo, voce, importo) VALUES (2016, 'I', 60, 500)")
         m.exec("INSERT INTO tblProgrammazione (anno, tipo, voce, importo) VALUES (2016, 'I', 61, 200)")
         m.exec("INSERT INTO tblProgrammazione (anno, tipo, voce, importo) VALUES (2016, 'E', 12, 300)")
-        Using d As New Dialogs()
-            Dim f As New EasyCensus2.frmRiConProg
-            f.Show()
+        Using d As New Dialogs(), parent As New Form With {.IsMdiContainer = True}
+            apriProgrammazione(parent).btnRiConProg.PerformClick()
+            Dim f = Application.OpenForms.OfType(Of EasyCensus2.frmRiConProg).Single()
             Dim sp As SplitContainer = f.pnlMain.Controls(1)
             Dim g As DataGridView = sp.Panel1.Controls(0).Controls(0)
             Edit(g, 0, "importo", "750", 1)
@@ -77,9 +87,9 @@ Public Class OrphanFormsTests
         m.exec("INSERT INTO tblProgrammazione (anno, tipo, voce, importo) VALUES (2016, 'I', 60, 500)")
         m.exec("INSERT INTO tblProgrammazione (anno, tipo, voce, importo) VALUES (2015, 'E', 12, 300)")
         m.exec("INSERT INTO tblProgrammazione (anno, tipo, voce, importo) VALUES (2016, 'E', 13, 100)")
-        Using d As New Dialogs()
-            Dim f As New EasyCensus2.frmProgrammed
-            f.Show()
+        Using d As New Dialogs(), parent As New Form With {.IsMdiContainer = True}
+            apriProgrammazione(parent).btnProgrammed.PerformClick()
+            Dim f = Application.OpenForms.OfType(Of EasyCensus2.frmProgrammed).Single()
             Assert.AreEqual("2015 2016", String.Join(" ", f.TabControl1.TabPages.Cast(Of TabPage).Select(Function(p) p.Text)))
             Assert.AreEqual(0, d.Messages.Count, String.Join(vbLf, d.Messages))
         End Using

@@ -49,7 +49,6 @@ Partial Class frmMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.AutoSize = True
         Me.ClientSize = New System.Drawing.Size(1046, 659)
         Me.Controls.Add(Me.MenuStrip1)
         Me.IsMdiContainer = True

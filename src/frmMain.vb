@@ -72,6 +72,8 @@ Public Class frmMain
 
         ' First we set the language.
         Dim language As String = My.Settings.lang
+        ' Set back as read: Mono saves a setting still at its default as an empty value.
+        My.Settings.lang = language
         ' The culture is set before any child form is created, so their resource strings load in
         ' the chosen language.
         Dim cultureInfo As New CultureInfo(language)

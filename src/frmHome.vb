@@ -344,6 +344,7 @@ Public Class frmHome
         btnStatodiCassa.Enabled = False
         btnObbligazioni.Enabled = False
         btnRicerca.Enabled = False
+        btnProgrammazione.Enabled = False
 
     End Sub
 
@@ -355,6 +356,7 @@ Public Class frmHome
         btnStatodiCassa.Enabled = True
         btnObbligazioni.Enabled = True
         btnRicerca.Enabled = True
+        btnProgrammazione.Enabled = True
 
     End Sub
 

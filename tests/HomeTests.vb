@@ -46,7 +46,7 @@ Public Class HomeTests
         EasyCensus2.My.Settings.fileDati = ""
         Using d As New Dialogs(file, DialogResult.Yes, casa)
             Dim h As frmHome = Avvia()
-            Assert.IsFalse(h.btnMastroIntroiti.Enabled)
+            Assert.IsFalse(h.btnMastroIntroiti.Enabled OrElse h.btnProgrammazione.Enabled)
 
             h.Button10.PerformClick()
 
@@ -55,7 +55,7 @@ Public Class HomeTests
             Assert.AreEqual(file, EasyCensus2.My.Settings.fileDati)
             Assert.AreEqual(file, Testo(h, "lblFileDatiName"))
             Assert.AreEqual("Provincia Nuova" & vbNewLine & "Casa Nuova", h.lblCasa.Text)
-            Assert.IsTrue(h.btnMastroIntroiti.Enabled AndAlso h.btnStatodiCassa.Enabled)
+            Assert.IsTrue(h.btnMastroIntroiti.Enabled AndAlso h.btnProgrammazione.Enabled)
             Dim m As New Model()
             Assert.IsTrue(m.query("SELECT * FROM tbl_versioni").Rows.Count > 0, "the upgrade ran")
         End Using

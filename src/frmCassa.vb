@@ -170,10 +170,10 @@ Public Class frmCassa
     End Sub
 
     Private Sub btnSaldoManuale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaldoManuale.Click
-        ' frmSaldoManuale only hides when closed, so the instance already made is shown again.
-        Dim f As Form = If(Application.OpenForms("frmSaldoManuale"), New frmSaldoManuale With {.Name = "frmSaldoManuale", .MdiParent = Me.MdiParent})
-        f.Show()
-        f.Activate()
+        ' frmSaldoManuale only hides when closed, so its default instance is shown again; it stays
+        ' outside the main window, whose closing it would otherwise cancel.
+        frmSaldoManuale.Show()
+        frmSaldoManuale.Activate()
     End Sub
 
     Private Sub updateTotal()

@@ -462,10 +462,10 @@ Public Class frmProgrammazione
     End Sub
 
     Private Sub btnProgrammed_Click(sender As Object, e As EventArgs) Handles btnProgrammed.Click
-        ' frmProgrammed only hides when closed, so the instance already made is shown again.
-        Dim f As Form = If(Application.OpenForms("frmProgrammed"), New frmProgrammed With {.Name = "frmProgrammed", .MdiParent = Me.MdiParent})
-        f.Show()
-        f.Activate()
+        ' frmProgrammed only hides when closed, so its default instance is shown again; it stays
+        ' outside the main window, whose closing it would otherwise cancel.
+        frmProgrammed.Show()
+        frmProgrammed.Activate()
     End Sub
 
     Private Sub btnRiConProg_Click(sender As Object, e As EventArgs) Handles btnRiConProg.Click

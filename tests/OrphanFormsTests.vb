@@ -92,6 +92,10 @@ Public Class OrphanFormsTests
             Dim f = Application.OpenForms.OfType(Of EasyCensus2.frmProgrammed).Single()
             Assert.AreEqual("2015 2016", String.Join(" ", f.TabControl1.TabPages.Cast(Of TabPage).Select(Function(p) p.Text)))
             Assert.AreEqual(0, d.Messages.Count, String.Join(vbLf, d.Messages))
+            ' Closed, it only hides, and the main window still closes.
+            f.Close()
+            parent.Close()
+            Assert.IsTrue(parent.IsDisposed)
         End Using
     End Sub
 

@@ -104,6 +104,25 @@ Public Class StampaTests
         End Try
     End Sub
 
+    <Test>
+    Public Sub ProgrammazionePrint_ShowsTheYearsPlannedLinesAndTheYearBeforesCash()
+        Dim m As New Model()
+        m.exec(String.Format("INSERT INTO tblProgrammazione (anno, tipo, voce, importo) VALUES ({0}, 'I', 61, 1200)", anno))
+        m.exec(String.Format("INSERT INTO tblProgrammazione (anno, tipo, voce, importo) VALUES ({0}, 'E', 12, 300)", anno))
+        m.exec(String.Format("INSERT INTO tbl_Giorni ([ID Giorni], Mese, Anno, Flag) VALUES (4, 12, {0}, True)", anno - 1))
+        m.exec("INSERT INTO tbl_StatoDiCassa ([ID StatoCassa], [ID Giorni], Importo1) VALUES (4, 4, 250)")
+        Dim programmazione As New frmProgrammazione With {.Name = "frmProgrammazione", .MdiParent = main}
+        programmazione.Show()
+        Using d As New Dialogs()
+            programmazione.btnPrint.PerformClick()
+            Assert.IsEmpty(d.Messages)
+        End Using
+        Assert.AreEqual("anno: " & anno, Shown("anno").Text)
+        Assert.AreEqual("resto_precedente: 250", Shown("resto_precedente").Text)
+        Assert.AreEqual("1200", Rows("Introiti", "importo"))
+        Assert.AreEqual("300", Rows("Esiti", "importo"))
+    End Sub
+
     ''' <summary>
     ''' Opens the notes dialog with frmStampa's button, lets work act on it as a user would, and
     ''' closes it with its close button.

@@ -58,8 +58,9 @@ Public Class frmCassa
         bsGiorni.MoveLast()
         bnvDati.BindingSource = bsGiorni
 
-        txtAnno.DataBindings.Add("Text", bsGiorni, "Anno")
-        Dim bindMese As Binding = New Binding("Text", bsGiorni, "Mese", True)
+        ' The boxes only show the current month: nothing is written back (the month's name could not be).
+        txtAnno.DataBindings.Add("Text", bsGiorni, "Anno", False, DataSourceUpdateMode.Never)
+        Dim bindMese As Binding = New Binding("Text", bsGiorni, "Mese", True, DataSourceUpdateMode.Never)
         AddHandler bindMese.Format, AddressOf FormatMese
         txtMese.DataBindings.Add(bindMese)
 

@@ -140,4 +140,13 @@ Public Class CassaTests
         End Using
     End Sub
 
+    <Test> Public Sub ChiudiChiudeLaFinestra()
+        Dim c = apriCassa()
+        Using d As New Dialogs()
+            nuovoMese(c, 12, 2024)
+            c.btnClose.PerformClick()
+            Assert.IsTrue(c.IsDisposed)
+        End Using
+    End Sub
+
 End Class

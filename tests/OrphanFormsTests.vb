@@ -56,6 +56,9 @@ Public Class OrphanFormsTests
             ' frmCassa shows the last month made, February.
             c.btnChiudiCassa.PerformClick()
             Assert.AreEqual(1400, m.query("SELECT Importo FROM tblSaldo WHERE Mese = 2").Rows(0)(0))
+            ' Salva once more: the deleted balance's key was not given to February's, so nothing changes.
+            f.btnSave.PerformClick()
+            Assert.AreEqual("1 2016 1200|2 2016 1400", String.Join("|", m.query("SELECT Mese, Anno, Importo FROM tblSaldo ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))))
             Assert.AreEqual(3, d.Messages.Count, String.Join(vbLf, d.Messages))
         End Using
     End Sub

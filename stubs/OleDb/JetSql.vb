@@ -89,6 +89,8 @@ Namespace Global.System.Data.OleDb
             If m.Success Then sql = Crosstab(m, c)
 
             If Regex.IsMatch(sql, "^\s*(CREATE|ALTER)\s+TABLE\b", Opts) Then
+                ' A counter never hands out a number twice, not even the highest deleted one.
+                sql = Regex.Replace(sql, "\bCOUNTER\s+PRIMARY\s+KEY\b", "INTEGER PRIMARY KEY AUTOINCREMENT", Opts)
                 sql = Regex.Replace(sql, "\bCOUNTER\b", "INTEGER", Opts)
                 ' SQLite's reader knows BYTE by this name only.
                 sql = Regex.Replace(sql, "\bBYTE\b", "TINYINT", Opts)
@@ -101,19 +103,26 @@ Namespace Global.System.Data.OleDb
         ''' <summary>
         ''' SQLite cannot change a column, so the table is rebuilt with the new definition of that
         ''' column and the others as they stand, and its rows are copied across.
+        ''' A counter key stays one, and goes on from the number it had reached.
         ''' </summary>
         Private Function AlterColumn(table As String, column As String, definition As String, c As SqliteCommand) As String
             Dim cols As New List(Of String)
+            Dim counter As Boolean
+            Using info As New SqliteCommand("SELECT sql LIKE '%AUTOINCREMENT%' FROM sqlite_master WHERE name = ? COLLATE NOCASE", c.Connection)
+                info.Parameters.Add(New SqliteParameter With {.Value = table})
+                counter = Convert.ToBoolean(info.ExecuteScalar())
+            End Using
             Using info As New SqliteCommand("PRAGMA table_info(" & table & ")", c.Connection)
                 Using r As SqliteDataReader = info.ExecuteReader()
                     While r.Read()
                         Dim def As String = r("type") & If(IsDBNull(r("dflt_value")), "", " DEFAULT " & r("dflt_value"))
                         If String.Equals(r("name"), column, StringComparison.OrdinalIgnoreCase) Then def = definition
-                        cols.Add("[" & r("name") & "] " & def & If(r("pk") <> 0, " PRIMARY KEY", ""))
+                        cols.Add("[" & r("name") & "] " & def & If(r("pk") <> 0, " PRIMARY KEY" & If(counter, " AUTOINCREMENT", ""), ""))
                     End While
                 End Using
             End Using
-            Return String.Format("CREATE TABLE jet_rebuild ({1}); INSERT INTO jet_rebuild SELECT * FROM {0}; DROP TABLE {0}; ALTER TABLE jet_rebuild RENAME TO {0}", table, String.Join(", ", cols))
+            Return String.Format("CREATE TABLE jet_rebuild ({1}); INSERT INTO jet_rebuild SELECT * FROM {0}; {2}DROP TABLE {0}; ALTER TABLE jet_rebuild RENAME TO {0}", table, String.Join(", ", cols),
+                                 If(counter, "DELETE FROM sqlite_sequence WHERE name = 'jet_rebuild'; UPDATE sqlite_sequence SET name = 'jet_rebuild' WHERE name = '" & table & "' COLLATE NOCASE; ", ""))
         End Function
 
         ''' <summary>

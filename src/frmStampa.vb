@@ -137,7 +137,7 @@ Public Class frmStampa
 
         Dim model As New Model()
         Dim tab As DataTable
-        Dim sql As String = "SELECT Tab_introiti.INT_descrizione AS descrizione, Tab_introiti.INT_data AS data, TAB_voci_info.VOC_descrizione AS voce, Tab_introiti.INT_importo AS importo  " _
+        Dim sql As String = "SELECT Tab_introiti.INT_descrizione AS descrizione, Tab_introiti.INT_data AS data, TAB_voci_info.VOC_descrizione AS voce, Tab_introiti.INT_importo AS importo, num  " _
                               & "From ((TAB_voci INNER JOIN TAB_voci_info ON TAB_voci.VOC_codice = TAB_voci_info.VOC_codice) LEFT OUTER JOIN  Tab_introiti ON TAB_voci.VOC_codice = Tab_introiti.INT_codice)  " _
                                 & "WHERE (TAB_voci_info.VOC_lang = @lang) AND (DatePart('yyyy', Tab_introiti.INT_data) = @anno) AND (DatePart('m', Tab_introiti.INT_data) = @mese) " _
                               & "ORDER BY Tab_introiti.INT_data, Tab_introiti.INT_num"

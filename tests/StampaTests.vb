@@ -83,6 +83,16 @@ Public Class StampaTests
     End Sub
 
     <Test>
+    Public Sub IntroitiRaggruppati_CarryEachRowsNum()
+        ' num ties the detail lines of a split entry together; the grouped report groups on it.
+        Call New Model().exec("UPDATE Tab_introiti SET num = 9")
+        Using d As New Dialogs()
+            stampa.cmdIntroitiRaggr.PerformClick()
+        End Using
+        Assert.AreEqual("9 500", Rows("DataSet1", "num", "importo"))
+    End Sub
+
+    <Test>
     Public Sub Report_RefusesAParameterItDoesNotDeclare()
         ' The program reads reports\<name>.rdlc from its current folder: here a copy whose
         ' rptObbligazioni no longer declares provincia.

@@ -84,6 +84,9 @@ Public Class frmProgrammed
         Dim dgvI As DataGridView
         adapterI.Fill(ds)
         dtI = ds.Tables(0)
+        ' Rows added in the grid take the tab's year and the grid's type, as in Common.DaDettagLi.
+        dtI.Columns("anno").DefaultValue = anno
+        dtI.Columns("tipo").DefaultValue = "I"
         dgvI = Common.GroupingGridItem(dtI)
 
 
@@ -92,6 +95,8 @@ Public Class frmProgrammed
         Dim dgvE As DataGridView
         adapterE.Fill(ds2)
         dtE = ds2.Tables(0)
+        dtE.Columns("anno").DefaultValue = anno
+        dtE.Columns("tipo").DefaultValue = "E"
         dgvE = Common.GroupingGridItem(dtE)
 
         Dim btnSave As New Button

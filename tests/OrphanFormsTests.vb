@@ -84,6 +84,29 @@ Public Class OrphanFormsTests
     End Sub
 
     <Test>
+    Public Sub Programmed_LineAddedAndSavedKeepsItsYearAndType()
+        TestData.UpgradedDataFile()
+        Dim m As New EasyCensus2.Model()
+        m.exec("INSERT INTO tblProgrammazione (anno, tipo, voce, importo) VALUES (2016, 'I', 61, 50)")
+        m.exec("INSERT INTO tblProgrammazione (anno, tipo, voce, importo) VALUES (2016, 'E', 13, 100)")
+        Using d As New Dialogs(), parent As New Form With {.IsMdiContainer = True}
+            apriProgrammazione(parent).btnProgrammed.PerformClick()
+            Using f = Application.OpenForms.OfType(Of EasyCensus2.frmProgrammed).Single()
+                Dim page As TabPage = f.TabControl1.SelectedTab
+                Dim g As DataGridView = CType(page.Controls(0), SplitContainer).Panel1.Controls(0).Controls(0)
+                Dim n = NuovaRiga(g)
+                Scrivi(g, n, "voce", "ALTRI STIPENDI")
+                Scrivi(g, n, "importo", "25")
+                Vai(g, 0)
+                CType(page.Controls(1), Button).PerformClick()
+                Assert.AreEqual(0, d.Messages.Count, String.Join(vbLf, d.Messages))
+            End Using
+        End Using
+        Dim dt As DataTable = m.query("SELECT anno, tipo, voce, importo FROM tblProgrammazione ORDER BY id")
+        Assert.AreEqual("2016 I 61 50|2016 E 13 100|2016 I 74 25", String.Join("|", dt.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))))
+    End Sub
+
+    <Test>
     Public Sub Programmed_ShowsOneTabPerPlannedYear()
         TestData.UpgradedDataFile()
         Dim m As New EasyCensus2.Model()

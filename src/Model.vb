@@ -67,6 +67,8 @@ Public Class Model
             ex = ex2.Message
             MsgBox(ex2.Message)
         Finally
+            ' Also when con.Open failed: staged parameters never carry over to the next call.
+            params.Clear()
             con.Close()
         End Try
     End Sub
@@ -104,6 +106,7 @@ Public Class Model
             MsgBox(ex2.Message)
             Return New DataTable
         Finally
+            params.Clear()
             con.Close()
         End Try
         If (con.State = ConnectionState.Open) Then con.Close()
@@ -1610,6 +1613,8 @@ Public Class Model
                     params.Add(param)
 
                     exec("INSERT INTO TAB_nome_casa (nome_prov, nome_casa, prov, casa, tipo) VALUES (@nome_prov, @nome_casa, @prov, @casa, @tipo)")
+                    dr.Close()
+                    con.Close()
                 Else
                     Throw New Exception(My.Resources.frmHome008)
                 End If

@@ -77,6 +77,15 @@ Public Class ModelTests
         Assert.AreEqual(150.5, r("importo"))
         Assert.AreEqual("Spesa", m.getTabDati("E", 2016, 3).Rows(0)("descrizione"))
         Assert.AreEqual(0, m.getTabDati("I", 2016, 2).Rows.Count)
+
+        ' Calls whose connection cannot open drop the parameters they staged: none binds later.
+        Using New Dialogs()
+            m.setFileDati(EasyCensus2.My.Settings.fileDati & ".missing")
+            m.insertDati("I", New Date(2016, 3, 9), 1, "x", 61)
+            m.getTabDati("I", 2015, 1)
+        End Using
+        m.setFileDati(EasyCensus2.My.Settings.fileDati)
+        Assert.AreEqual(1, m.getTabDati("I", 2016, 3).Rows.Count)
     End Sub
 
     ''' <summary>

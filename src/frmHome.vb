@@ -63,7 +63,7 @@ Public Class frmHome
             My.Settings.Save()
             lblFileDatiName.Text = fd
             lblFileDatiInfo.Text = "File dati caricato:"
-            For Each frm In Me.MdiChildren
+            For Each frm In Me.MdiParent.MdiChildren
                 If Not frm.Name Is "frmHome" Then
                     frm.Close()
                 End If
@@ -363,7 +363,7 @@ Public Class frmHome
 
     Private Sub bgwUpgrade_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwUpgrade.DoWork
         curVersion = Application.ProductVersion
-        Dim Address As String = "http://updates.example/easycensus2/versione20170111.txt"
+        Dim Address As String = "https://updates.example/easycensus2/versione20170111.txt"
         Try
             Dim Req As System.Net.WebRequest
             Req = System.Net.WebRequest.Create(Address)
@@ -373,6 +373,8 @@ Public Class frmHome
             Dim sr As New System.IO.StreamReader(resp)
             Dim uResponse As Integer = 0
             newVersion = sr.ReadToEnd
+            ' Closing the reader closes the response stream, which releases the connection.
+            sr.Close()
 
         Catch ex As Exception
         End Try
@@ -387,7 +389,7 @@ Public Class frmHome
             lblUpdateLink.Text = My.Resources.frmHome011
             lblUpdateInfo.Visible = True
             lblUpdateLink.Visible = True
-            WebBrowser1.Tag = "http://updates.example/easycensus2/setup-easycensus2-" & newVersion & ".exe"
+            WebBrowser1.Tag = "https://updates.example/easycensus2/setup-easycensus2-" & newVersion & ".exe"
 
         End If
     End Sub

@@ -58,7 +58,8 @@ Public Class frmMain
                 .MdiParent = Me
                 ' The name of the open form is sent to frmHelp's variable
                 ' and used to view the associated help section.
-                .helpFile = ActiveMdiChild.Name
+                ' With no child open, helpFile keeps its "index" default.
+                If ActiveMdiChild IsNot Nothing Then .helpFile = ActiveMdiChild.Name
                 ' The form is now shown after being fully configured
                 ' above.
                 .Show()

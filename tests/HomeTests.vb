@@ -58,6 +58,12 @@ Public Class HomeTests
             Assert.IsTrue(h.btnMastroIntroiti.Enabled AndAlso h.btnProgrammazione.Enabled)
             Dim m As New Model()
             Assert.IsTrue(m.query("SELECT * FROM tbl_versioni").Rows.Count > 0, "the upgrade ran")
+
+            ' Loading a file again closes the windows still showing the old one.
+            h.btnMastroIntroiti.PerformClick()
+            d.Answers.Enqueue(file)
+            h.Button10.PerformClick()
+            Assert.AreEqual({h}, main.MdiChildren)
         End Using
     End Sub
 
@@ -193,6 +199,10 @@ Public Class HomeTests
                 h.Activate()
                 GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(main, {New KeyEventArgs(Keys.F1)})
                 Assert.AreEqual("frmProva", main.MdiChildren.OfType(Of frmHelp)().Single().helpFile)
+                ' With every window closed, F1 opens the index.
+                Array.ForEach(main.MdiChildren, Sub(c) c.Close())
+                GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(main, {New KeyEventArgs(Keys.F1)})
+                Assert.AreEqual("index", main.MdiChildren.OfType(Of frmHelp)().Single().helpFile)
 
                 ' A form's page in the user's language comes first, else the index.
                 For Each caso In {({"frmProva", Path.GetFileName(pagina)}), ({"frmAltro", "index.html"})}

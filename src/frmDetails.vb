@@ -267,9 +267,9 @@ Public Class frmDetails
 
     Private Sub frmDetails_Closing(sender As Object, e As CancelEventArgs) Handles Me.FormClosing
         If txtTotPartial.Text <> txtTotNeeded.Text Then
-            ' Subtracting the two strings converts them to numbers, and assigning to Integer
-            ' rounds the result, so the message shows whole units only.
-            Dim scarto As Integer = txtTotNeeded.Text - txtTotPartial.Text
+            ' Subtracting the two strings converts them to numbers; the difference is rounded to
+            ' cents, so 100 against 99.80 asks for 0.2 more.
+            Dim scarto As Double = Math.Round(txtTotNeeded.Text - txtTotPartial.Text, 2)
             Dim AvailableInScarto As String
             If scarto > 0 Then
                 MsgBox("Attenzione Importi Non Corrispondenti - Inserire il Rimanente di: " & scarto)
@@ -284,9 +284,10 @@ Public Class frmDetails
             e.Cancel = True
         End If
 
-        ' With more than one grid row, the head row is linked to itself through num and the
-        ' required total goes into importo2. Otherwise importo2 is reset to 0.
-        If dgvDetails.RowCount > 1 Then
+        ' With more than one row in the table (the grid also counts its new row), the head row is
+        ' linked to itself through num and the required total goes into importo2. Otherwise
+        ' importo2 is reset to 0.
+        If ddt.Rows.Count > 1 Then
             Dim par As New OleDb.OleDbParameter("@p1", OleDb.OleDbType.Integer)
             par.Value = id
             db.params.Add(par)

@@ -164,7 +164,23 @@ Public Class DatiTests
         Dim f As frmDati = ApriIntroiti(2024, 4)
         f.dgvDati.CurrentCell = f.dgvDati.Rows(0).Cells("descrizione")
 
-        ' frmDetails is modal: it is driven from a timer inside its own loop.
+        ' frmDetails is modal: it is driven from a timer inside its own loop. Saved untouched, the
+        ' entry is not split.
+        Dim t0 As New Timer With {.Interval = 100}
+        AddHandler t0.Tick, Sub()
+                                Dim d As frmDetails = Application.OpenForms.OfType(Of frmDetails).FirstOrDefault(Function(x) x.Visible)
+                                If d Is Nothing Then Return
+                                t0.Stop()
+                                d.btnSave.PerformClick()
+                            End Sub
+        t0.Start()
+        f.btnDettagli.PerformClick()
+        t0.Dispose()
+        Dim untouched As DataRow = m.query("SELECT INT_importo2, num FROM TAB_introiti").Rows(0)
+        Assert.AreEqual(0, CDbl(untouched("INT_importo2")))
+        Assert.IsTrue(IsDBNull(untouched("num")))
+        f.dgvDati.CurrentCell = f.dgvDati.Rows(0).Cells("descrizione")
+
         Dim shown As Integer = -1, refused As Boolean
         Dim tm As New Timer With {.Interval = 100}
         AddHandler tm.Tick, Sub()

@@ -171,8 +171,8 @@ Public Class frmCassa
     End Sub
 
     Private Sub btnSaldoManuale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaldoManuale.Click
-        ' frmSaldoManuale only hides when closed, so its default instance is shown again; it stays
-        ' outside the main window, whose closing it would otherwise cancel.
+        ' frmSaldoManuale only hides when the user closes it, so its default instance is shown
+        ' again; it stays outside the main window.
         frmSaldoManuale.Show()
         frmSaldoManuale.Activate()
     End Sub

@@ -8,9 +8,10 @@ Public Class frmSaldoManuale
     Dim nSaldo As New Model
 
     ''' <summary>
-    ''' Hides instead of closing, so the same instance can be shown again.
+    ''' Hides instead of closing when the user closes it, so the same instance can be shown again.
     ''' </summary>
     Private Sub frmSaldoManuale_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If e.CloseReason <> CloseReason.UserClosing Then Return
         Me.Hide()
         e.Cancel = True
     End Sub
@@ -42,6 +43,8 @@ Public Class frmSaldoManuale
 
 
     Private Sub btnSave_Click(sender As System.Object, e As System.EventArgs) Handles btnSave.Click
+        ' With no year in tbl_Giorni no grid was made.
+        If pnlMain.Controls.Count = 0 Then Exit Sub
         Dim g As DataGridView = pnlMain.Controls(0)
         Dim t As DataTable = g.DataSource
 

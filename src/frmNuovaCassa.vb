@@ -5,8 +5,9 @@ Public Class frmNuovaCassa
     Private Sub btnCreare_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreare.Click
         Dim mass As New Model
         ' SelectedValue comes from the untyped "Mese" column and is converted here. If no month is
-        ' selected it becomes 0.
+        ' selected it becomes 0, and no cash is made.
         Dim mese As Integer = CType(cmbMese.SelectedValue, Integer)
+        If mese = 0 Then Exit Sub
         Dim anno As Integer = CType(cmbAnno.Text, Integer)
 
         'Cerco nel DB se esiste una cassa gia per il periodo selezionato

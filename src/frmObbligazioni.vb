@@ -47,8 +47,9 @@ Public Class frmObbligazioni
         nomeMese(11) = My.Resources.Novembre
         nomeMese(12) = My.Resources.Dicembre
 
-        ' A name that matches no month gives -1, which is written back as the month value.
-        e.Value = Array.IndexOf(nomeMese, e.Value)
+        ' A name that matches no month stays text, which the binding cannot convert: the month
+        ' value is left as it was.
+        If Array.IndexOf(nomeMese, e.Value) > 0 Then e.Value = Array.IndexOf(nomeMese, e.Value)
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click

@@ -263,8 +263,8 @@ Public Class frmProgrammazione
                 dgvEsiti.Rows(e.RowIndex).Cells("tipo").Value = "E"
 
                 daE.Update(ds.Tables("tblprogE"))
-                ' Acts on the whole DataSet, so pending changes in tblprogI are accepted as well.
-                ds.AcceptChanges()
+                ' Only this table: pending changes in tblprogI wait for their own grid's save.
+                ds.Tables("tblprogE").AcceptChanges()
                 updateTotal()
             End If
         Catch ex As Exception
@@ -285,7 +285,7 @@ Public Class frmProgrammazione
                 dgvIntroiti.Rows(e.RowIndex).Cells("tipo").Value = "I"
 
                 daI.Update(ds.Tables("tblprogI"))
-                ds.AcceptChanges()
+                ds.Tables("tblprogI").AcceptChanges()
                 updateTotal()
             End If
         Catch ex As Exception

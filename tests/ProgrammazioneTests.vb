@@ -53,6 +53,38 @@ Public Class ProgrammazioneTests
     End Sub
 
     <Test>
+    Public Sub EliminaAttendeLaSuaGriglia()
+        Dim f = Apri()
+        Using d As New Dialogs()
+            ' A line removed with Elimina or changed is saved when its own grid next leaves a row,
+            ' even if the other grid saved a line meanwhile.
+            Dim i = f.dgvIntroiti, e = f.dgvEsiti
+            Rimuovi(i, 2)
+            f.tabDati.SelectedTab = f.tabEsiti
+            Dim n = NuovaRiga(e)
+            Scrivi(e, n, "voce", "UTA -> UTENZE ACQUA")
+            Scrivi(e, n, "importo", "15")
+            Vai(e, 0)
+            Scrivi(e, 0, "importo", "45")
+            f.tabDati.SelectedTab = f.tabIntroiti
+            Scrivi(i, 0, "importo", "60")
+            Vai(i, 1)
+            f.tabDati.SelectedTab = f.tabEsiti
+            Vai(e, 1)
+            Assert.AreEqual("I,74,60 I,80,50 E,25,45 E,12,15", Righe(anno))
+            Assert.IsEmpty(d.Messages)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Elimina on a row, as .NET carries it out: its Rows.Remove deletes a bound grid's DataRow
+    ''' (Mono's takes the row off the grid only), and the grid, not focused, saves nothing yet.
+    ''' </summary>
+    Private Sub Rimuovi(g As DataGridView, row As Integer)
+        CType(g.BindingContext(g.DataSource), CurrencyManager).RemoveAt(row)
+    End Sub
+
+    <Test>
     Public Sub NuovoAnnoCopiaLeVoci()
         Dim f = Apri()
         Using d As New Dialogs()

@@ -342,15 +342,15 @@ Public Class frmProgrammazione
 
     Private Sub btnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
         If tabDati.SelectedTab Is tabEsiti Then
-            ' A grid row beyond the table's rows is the row for new entries; focus its voce cell
-            ' instead of adding another.
-            If dgvEsiti.RowCount > ds.Tables("tblprogE").Rows.Count Then
+            ' A grid row beyond the table's shown rows (deleted ones are not shown) is the row for
+            ' new entries; focus its voce cell instead of adding another.
+            If dgvEsiti.RowCount > ds.Tables("tblprogE").DefaultView.Count Then
                 dgvEsiti.CurrentCell = dgvEsiti.Rows(dgvEsiti.RowCount - 1).Cells("voce")
                 Return
             End If
             dgvEsiti.Rows.Add()
         Else
-            If dgvIntroiti.RowCount > ds.Tables("tblprogI").Rows.Count Then
+            If dgvIntroiti.RowCount > ds.Tables("tblprogI").DefaultView.Count Then
                 dgvIntroiti.CurrentCell = dgvIntroiti.Rows(dgvIntroiti.RowCount - 1).Cells("voce")
                 Return
             End If

@@ -57,7 +57,8 @@ Public Class ProgrammazioneTests
         Dim f = Apri()
         Using d As New Dialogs()
             ' A line removed with Elimina or changed is saved when its own grid next leaves a row,
-            ' even if the other grid saved a line meanwhile.
+            ' even if the other grid saved a line meanwhile; Aggiungi then goes to the row for new
+            ' entries.
             Dim i = f.dgvIntroiti, e = f.dgvEsiti
             Rimuovi(i, 2)
             f.tabDati.SelectedTab = f.tabEsiti
@@ -72,6 +73,9 @@ Public Class ProgrammazioneTests
             f.tabDati.SelectedTab = f.tabEsiti
             Vai(e, 1)
             Assert.AreEqual("I,74,60 I,80,50 E,25,45 E,12,15", Righe(anno))
+            Rimuovi(e, 0)
+            f.btnAdd.PerformClick()
+            Assert.AreEqual("voce", e.CurrentCell.OwningColumn.Name)
             Assert.IsEmpty(d.Messages)
         End Using
     End Sub

@@ -341,6 +341,8 @@ Public Class frmProgrammazione
     End Sub
 
     Private Sub btnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
+        ' With no year loaded (e.g. an empty data file) there is no table to add to.
+        If IsNothing(ds.Tables("tblprogE")) Then Exit Sub
         If tabDati.SelectedTab Is tabEsiti Then
             ' A grid row beyond the table's shown rows (deleted ones are not shown) is the row for
             ' new entries; focus its voce cell instead of adding another.

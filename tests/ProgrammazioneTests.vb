@@ -89,6 +89,21 @@ Public Class ProgrammazioneTests
     End Sub
 
     <Test>
+    Public Sub AggiungiSenzaAnni()
+        ' A data file with nothing planned yet: no year is loaded, and Aggiungi does nothing.
+        TestData.UpgradedDataFile()
+        main.Show()
+        Dim f As New frmProgrammazione With {.Name = "frmProgrammazione", .MdiParent = main}
+        f.Show()
+        Using d As New Dialogs()
+            f.btnAdd.PerformClick()
+            f.tabDati.SelectedTab = f.tabEsiti
+            f.btnAdd.PerformClick()
+            Assert.IsEmpty(d.Messages)
+        End Using
+    End Sub
+
+    <Test>
     Public Sub NuovoAnnoCopiaLeVoci()
         Dim f = Apri()
         Using d As New Dialogs()

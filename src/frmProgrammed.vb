@@ -178,7 +178,7 @@ Public Class frmProgrammed
     End Sub
 
     Private Sub dgvR_RowValidating(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs)
-        MsgBox("validating" & e.ColumnIndex)
+        Debug.Print("validating" & e.ColumnIndex)
     End Sub
 
     Private Sub dgvR_EditingControlShowing(ByVal sender As Object, _

@@ -97,6 +97,8 @@ Public Class OrphanFormsTests
                 Dim n = NuovaRiga(g)
                 Scrivi(g, n, "voce", "ALTRI STIPENDI")
                 Scrivi(g, n, "importo", "25")
+                ' .NET's grid raises RowValidating on the row it leaves; Mono's does not.
+                GetType(DataGridView).GetMethod("OnRowValidating", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(g, {New DataGridViewCellCancelEventArgs(0, n)})
                 Vai(g, 0)
                 CType(page.Controls(1), Button).PerformClick()
                 Assert.AreEqual(0, d.Messages.Count, String.Join(vbLf, d.Messages))

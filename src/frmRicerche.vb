@@ -243,7 +243,7 @@ Public Class frmRicerche
             frmRapportino.MdiParent = Me.MdiParent
             frmRapportino.Show()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Errore")
         Finally
             btnPrint.Enabled = True
         End Try

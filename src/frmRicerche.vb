@@ -28,9 +28,9 @@ Public Class frmRicerche
 
         ' First day of the current month: on the 23rd, AddDays(-22) gives the 1st.
         dataDal.Value = Today.Date.AddDays(-Today.Day + 1)
-        ' A month ahead, then back by today's day number: 23 Sept becomes 23 Oct, then 30 Sept.
-        dataAl.Value = Today.Date.AddMonths(1)
-        dataAl.Value = dataAl.Value.Date.AddDays(-Today.Day)
+        ' A month ahead of that first day, then back one day: 23 Sept gives 1 Oct, then 30 Sept.
+        dataAl.Value = dataDal.Value.Date.AddMonths(1)
+        dataAl.Value = dataAl.Value.Date.AddDays(-1)
 
 
         ''imposta la lista dei conti

@@ -186,8 +186,9 @@ Public Class frmRicerche
             db.params.Add(param)
         End If
 
-        ' The grid starts in date order, matching the initial orderBy of "data ASC".
+        ' The grid starts in date order, so the print's orderBy starts again at "data ASC".
         strQuery &= " ORDER BY t." & queryPrefissoCampi & "data"
+        orderBy = "data ASC"
 
         dbResult = db.query(strQuery)
 

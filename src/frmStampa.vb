@@ -180,13 +180,13 @@ Public Class frmStampa
 
     Private Sub cmdIntroitiRaggr_Click(sender As Object, e As EventArgs) Handles cmdIntroitiRaggr.Click
         Try
-            cmdIntroiti.Enabled = False
+            cmdIntroitiRaggr.Enabled = False
             print_introiti("rptDatiRaggr")
 
         Catch ex As Exception
 
         Finally
-            cmdIntroiti.Enabled = True
+            cmdIntroitiRaggr.Enabled = True
         End Try
     End Sub
 

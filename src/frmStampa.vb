@@ -47,8 +47,8 @@ Public Class frmStampa
     End Sub
 
     ''' <summary>
-    ''' Any error while building the report is discarded without a message. Finally re-enables the
-    ''' button either way.
+    ''' Any error while building the report is shown in a message. Finally re-enables the button
+    ''' either way.
     ''' </summary>
     Private Sub cmdEsitiRaggr_Click(sender As Object, e As EventArgs) Handles cmdEsitiRaggr.Click
         Try
@@ -56,7 +56,7 @@ Public Class frmStampa
             print_esiti("rptDatiRaggr")
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Errore")
         Finally
             cmdEsitiRaggr.Enabled = True
         End Try
@@ -69,7 +69,7 @@ Public Class frmStampa
             print_esiti("rptDati")
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Errore")
         Finally
             cmdEsiti.Enabled = True
         End Try
@@ -248,7 +248,7 @@ Public Class frmStampa
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Errore")
         Finally
             cmdRiepilogoGenerale.Enabled = True
 
@@ -327,7 +327,7 @@ Public Class frmStampa
             viewer.Show()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Errore")
         Finally
             cmdSenzaSottovoci.Enabled = True
         End Try

@@ -184,7 +184,7 @@ Public Class frmStampa
             print_introiti("rptDatiRaggr")
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Errore")
         Finally
             cmdIntroitiRaggr.Enabled = True
         End Try
@@ -197,7 +197,7 @@ Public Class frmStampa
             cmdIntroiti.Enabled = False
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Errore")
         Finally
             cmdIntroiti.Enabled = True
         End Try

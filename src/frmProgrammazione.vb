@@ -297,15 +297,15 @@ Public Class frmProgrammazione
     Private Sub updateTotal()
         Dim totInt, totEsi As Double
         Try
-            ' Cells with no value, such as the row for new entries, are skipped. Example: 100 and
-            ' 250.5 give 350.50, digits grouped.
+            ' Cells with no number, such as the row for new entries or a null amount, are skipped.
+            ' Example: 100 and 250.5 give 350.50, digits grouped.
             For Each riga As DataGridViewRow In dgvIntroiti.Rows
-                If Not IsNothing(riga.Cells("importo").Value) Then
+                If IsNumeric(riga.Cells("importo").Value) Then
                     totInt += riga.Cells("importo").Value
                 End If
             Next
             For Each riga As DataGridViewRow In dgvEsiti.Rows
-                If Not IsNothing(riga.Cells("importo").Value) Then
+                If IsNumeric(riga.Cells("importo").Value) Then
                     totEsi += riga.Cells("importo").Value
                 End If
             Next

@@ -69,7 +69,10 @@ Public Class frmRiConProg
         sp.Panel2.Controls.Add(p2)
 
         ' btnSave goes in first and sp second, and btnSave_Click reads the SplitContainer at
-        ' Controls(1), so this order must stay.
+        ' Controls(1), so this order must stay. The previous year's controls are disposed first.
+        For Each c As Control In Me.pnlMain.Controls.Cast(Of Control).ToList()
+            c.Dispose()
+        Next
         Me.pnlMain.Controls.Clear()
         Me.pnlMain.Controls.Add(btnSave)
         Me.pnlMain.Controls.Add(sp)

@@ -263,8 +263,8 @@ Public Class frmProgrammazione
                 dgvEsiti.Rows(e.RowIndex).Cells("tipo").Value = "E"
 
                 daE.Update(ds.Tables("tblprogE"))
-                ' Acts on the whole DataSet, so pending changes in tblprogI are accepted as well.
-                ds.AcceptChanges()
+                ' Only this table: pending changes in tblprogI wait for their own grid's save.
+                ds.Tables("tblprogE").AcceptChanges()
                 updateTotal()
             End If
         Catch ex As Exception
@@ -285,7 +285,7 @@ Public Class frmProgrammazione
                 dgvIntroiti.Rows(e.RowIndex).Cells("tipo").Value = "I"
 
                 daI.Update(ds.Tables("tblprogI"))
-                ds.AcceptChanges()
+                ds.Tables("tblprogI").AcceptChanges()
                 updateTotal()
             End If
         Catch ex As Exception
@@ -297,15 +297,15 @@ Public Class frmProgrammazione
     Private Sub updateTotal()
         Dim totInt, totEsi As Double
         Try
-            ' Cells with no value, such as the row for new entries, are skipped. Example: 100 and
-            ' 250.5 give 350.50, digits grouped.
+            ' Cells with no number, such as the row for new entries or a null amount, are skipped.
+            ' Example: 100 and 250.5 give 350.50, digits grouped.
             For Each riga As DataGridViewRow In dgvIntroiti.Rows
-                If Not IsNothing(riga.Cells("importo").Value) Then
+                If IsNumeric(riga.Cells("importo").Value) Then
                     totInt += riga.Cells("importo").Value
                 End If
             Next
             For Each riga As DataGridViewRow In dgvEsiti.Rows
-                If Not IsNothing(riga.Cells("importo").Value) Then
+                If IsNumeric(riga.Cells("importo").Value) Then
                     totEsi += riga.Cells("importo").Value
                 End If
             Next
@@ -341,16 +341,18 @@ Public Class frmProgrammazione
     End Sub
 
     Private Sub btnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
+        ' With no year loaded (e.g. an empty data file) there is no table to add to.
+        If IsNothing(ds.Tables("tblprogE")) Then Exit Sub
         If tabDati.SelectedTab Is tabEsiti Then
-            ' A grid row beyond the table's rows is the row for new entries; focus its voce cell
-            ' instead of adding another.
-            If dgvEsiti.RowCount > ds.Tables("tblprogE").Rows.Count Then
+            ' A grid row beyond the table's shown rows (deleted ones are not shown) is the row for
+            ' new entries; focus its voce cell instead of adding another.
+            If dgvEsiti.RowCount > ds.Tables("tblprogE").DefaultView.Count Then
                 dgvEsiti.CurrentCell = dgvEsiti.Rows(dgvEsiti.RowCount - 1).Cells("voce")
                 Return
             End If
             dgvEsiti.Rows.Add()
         Else
-            If dgvIntroiti.RowCount > ds.Tables("tblprogI").Rows.Count Then
+            If dgvIntroiti.RowCount > ds.Tables("tblprogI").DefaultView.Count Then
                 dgvIntroiti.CurrentCell = dgvIntroiti.Rows(dgvIntroiti.RowCount - 1).Cells("voce")
                 Return
             End If

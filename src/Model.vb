@@ -130,7 +130,6 @@ Public Class Model
     ''' returned row is read.
     ''' </summary>
     Public Function totCassa(anno As Integer, meseDa As Integer, meseA As Integer) As Double
-        Dim tot As Double = 0
         Dim sql As String = "SELECT (Importo1 + Importo2 + Importo3 + Importo4 + Importo5 + Importo6 + Importo7 + Importo8 + Importo9 + Importo10 + Importo11 + Importo12 + Importo13 + Importo14 + Importo15 + Importo16 + Importo16A + Importo16B + Importo17 + Importo18 + Importo19 + Importo19A + Importo19B + Importo19C + Importo19D + Importo13F + Importo14F + Importo15F + Importo16F - Importo20 - Importo21 - Importo21A - Importo21B - Importo21C) as total FROM tbl_StatoDiCassa INNER JOIN tbl_Giorni ON tbl_StatoDiCassa.[ID Giorni] = tbl_Giorni.[ID Giorni] WHERE (((tbl_Giorni.Mese)>= @meseDa AND (tbl_Giorni.Mese)<= @meseA AND ((tbl_Giorni.Anno)= @anno)))"
 
         ' Parameters go in placeholder order @meseDa, @meseA, @anno. Sizes 2 and 4 fit a month
@@ -312,9 +311,7 @@ Public Class Model
         Try
             Dim cmd As New OleDbCommand(String.Format("SELECT flag FROM tbl_giorni WHERE Anno = {0} AND mese = {1}", anno, mese), con)
             con.Open()
-            Dim dt As Boolean
-            dt = cmd.ExecuteScalar()
-            Return dt
+            Return cmd.ExecuteScalar()
         Catch ex2 As Exception
             ex = ex2.Message
         Finally
@@ -483,9 +480,7 @@ Public Class Model
         Try
             cmd = New OleDbCommand("SELECT MAX(" & idField & ") FROM " & tableName, con)
             con.Open()
-            Dim n As Integer
-            n = cmd.ExecuteScalar()
-            Return n
+            Return cmd.ExecuteScalar()
         Catch ex2 As Exception
             MsgBox(ex2.Message)
         Finally
@@ -497,8 +492,7 @@ Public Class Model
     ''' Uses the column named id.
     ''' </summary>
     Public Function getMaxId(tableName As String) As Integer
-        Dim idField As String = "id"
-        Return getMaxId(tableName, idField)
+        Return getMaxId(tableName, "id")
     End Function
 
     Public Function getTabEsiti(Anno As Integer, Mese As Integer) As DataTable
@@ -902,13 +896,13 @@ Public Class Model
         Return Me.query(sql)
     End Function
 
-    Public Function getProgrammazione(ByVal anno As Integer, ByVal i As String) As DataTable
+    Public Function getProgrammazione(ByVal anno As Integer, ByVal tipo As String) As DataTable
         Dim lang As String = My.Settings.lang
         Dim param As OleDbParameter
         param = New OleDbParameter("@lang", OleDbType.VarChar)
         param.Value = If(lang, "")
         params.Add(param)
-        If i = "I" Then
+        If tipo = "I" Then
             Return Me.query("SELECT tblProgrammazione.importo, TAB_voci_info.VOC_descrizione as voce, TAB_voci.VOC_estint as estint " _
              & " FROM ((TAB_voci_info INNER JOIN " _
              & " tblProgrammazione ON TAB_voci_info.VOC_codice = tblProgrammazione.voce) " _
@@ -1568,13 +1562,11 @@ Public Class Model
     Private Sub caricaFileCasa()
         Try
             Dim ofd As New OpenFileDialog()
-            Dim initialDirectory As String = "c:\easy"
 
-            ofd.InitialDirectory = initialDirectory
+            ofd.InitialDirectory = "c:\easy"
             ofd.Filter = "File casa (casa.mdb)|*.mdb"
 
-            Dim result As DialogResult = ofd.ShowDialog()
-            If result = Windows.Forms.DialogResult.OK Then
+            If ofd.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Dim filename = ofd.FileName
                 Dim directory As String = My.Application.Info.DirectoryPath
 

@@ -782,8 +782,7 @@ Public Class frmStampa
                         ' before any file is touched.
                         If Not mdl.cassaChiusa(mAnno, meseCorr) Then
                             If (MsgBox(String.Format(My.Resources.frmStampa014, months(meseCorr - 1) & " " & mAnno), vbYesNo + vbQuestion, "Chiudere la cassa?") = MsgBoxResult.Yes) Then
-                                Dim ret As Boolean = mdl.chiudereCassa(mAnno, meseCorr)
-                                If Not ret Then
+                                If Not mdl.chiudereCassa(mAnno, meseCorr) Then
                                     msg &= String.Format(My.Resources.frmStampa016 + vbNewLine, months(meseCorr - 1) & " " & mAnno)
                                     Continue For
                                 End If
@@ -820,8 +819,7 @@ Public Class frmStampa
                             catalog.Create("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & fpath & ";Jet OLEDB:Engine Type=5")
                             catalog = Nothing
 
-                            Dim connStr As String = String.Format("Provider=Microsoft.Jet.OLEDB.4.0;Data Source={0}", fpath)
-                            conn.ConnectionString = connStr
+                            conn.ConnectionString = String.Format("Provider=Microsoft.Jet.OLEDB.4.0;Data Source={0}", fpath)
                             conn.Open()
 
                             'tabella esiti

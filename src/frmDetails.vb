@@ -5,9 +5,9 @@ Public Class frmDetails
     ''' <summary>
     ''' This date is written to every row inserted or updated from this form.
     ''' </summary>
-    Public data As [Object]
+    Public data As Object
 #Disable Warning IDE1006 ' Naming Styles
-    Public TotalNeeded As [Object]
+    Public TotalNeeded As Object
 #Enable Warning IDE1006 ' Naming Styles
     Public dbPrefix As String
     ''' <summary>
@@ -225,10 +225,8 @@ Public Class frmDetails
         If dgvDetails.IsCurrentRowDirty Then
             Try
                 If IsDBNull(dgvDetails.Rows(e.RowIndex).Cells("descrizione").Value) Or IsNothing(dgvDetails.Rows(e.RowIndex).Cells("descrizione").Value) Then
-                    ' MsgBoxStyle.OkCancel (1) plus MsgBoxStyle.YesNo (4) adds up to 5, which
-                    ' shows Retry and Cancel buttons. Any answer other than Cancel keeps the row
-                    ' focused for correction.
-                    Dim msg = MsgBox(My.Resources.NonValidoDescrizione, MsgBoxStyle.OkCancel + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, My.Resources.NonValidoErrore)
+                    ' Any answer other than Cancel keeps the row focused for correction.
+                    Dim msg = MsgBox(My.Resources.NonValidoDescrizione, MsgBoxStyle.RetryCancel + MsgBoxStyle.Critical, My.Resources.NonValidoErrore)
 
                     If msg = MsgBoxResult.Cancel Then
                         dgvDetails.CancelEdit()
@@ -238,7 +236,7 @@ Public Class frmDetails
                     End If
 
                 ElseIf IsDBNull(dgvDetails.Rows(e.RowIndex).Cells("importo").Value) Or Not IsNumeric(dgvDetails.Rows(e.RowIndex).Cells("importo").Value) Then
-                    Dim msg = MsgBox(My.Resources.NonValidoImporto, MsgBoxStyle.OkCancel + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, My.Resources.NonValidoErrore)
+                    Dim msg = MsgBox(My.Resources.NonValidoImporto, MsgBoxStyle.RetryCancel + MsgBoxStyle.Critical, My.Resources.NonValidoErrore)
 
                     If msg = MsgBoxResult.Cancel Then
                         dgvDetails.CancelEdit()
@@ -248,7 +246,7 @@ Public Class frmDetails
                     End If
 
                 ElseIf IsDBNull(dgvDetails.Rows(e.RowIndex).Cells("voce").Value) Or Not IsNumeric(dgvDetails.Rows(e.RowIndex).Cells("voce").Value) Then
-                    Dim msg = MsgBox(My.Resources.NonValidoCodice, MsgBoxStyle.OkCancel + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, My.Resources.NonValidoErrore)
+                    Dim msg = MsgBox(My.Resources.NonValidoCodice, MsgBoxStyle.RetryCancel + MsgBoxStyle.Critical, My.Resources.NonValidoErrore)
 
                     If msg = MsgBoxResult.Cancel Then
                         dgvDetails.CancelEdit()
@@ -270,14 +268,12 @@ Public Class frmDetails
             ' Subtracting the two strings converts them to numbers; the difference is rounded to
             ' cents, so 100 against 99.80 asks for 0.2 more.
             Dim scarto As Double = Math.Round(txtTotNeeded.Text - txtTotPartial.Text, 2)
-            Dim AvailableInScarto As String
             If scarto > 0 Then
                 MsgBox("Attenzione Importi Non Corrispondenti - Inserire il Rimanente di: " & scarto)
 
             Else
                 MsgBox("Attenzione Importi non corrispondenti - Ridure l'importo di: " & scarto)
             End If
-            AvailableInScarto = CType(txtTotNeeded.Text, Double) - CType(txtTotPartial.Text, Double)
 
 
             ' The form stays open until both totals show the same formatted text.
@@ -319,8 +315,8 @@ Public Class frmDetails
                 db.exec("DELETE FROM " & dbTableName & " WHERE " & dbPrefix & "num = @pNum")
                 ' Accepting the deletion removes the row, so it is not reported as a change later.
                 e.Row.AcceptChanges()
-            Catch exe As Exception
-                MsgBox(exe.Message)
+            Catch ex As Exception
+                MsgBox(ex.Message)
                 e.Row.RejectChanges()
             End Try
 

@@ -77,7 +77,7 @@ Public Class frmObbligazioni
                             ' An empty or non-numeric amount is rejected here, before it reaches
                             ' the bound data and raises DataError.
                             If (e.FormattedValue.length = 0 Or Not IsNumeric(e.FormattedValue.ToString)) Then
-                                Dim result = MsgBox(My.Resources.frmObb001, MsgBoxStyle.OkCancel Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, My.Resources.NonValidoErrore)
+                                Dim result = MsgBox(My.Resources.frmObb001, MsgBoxStyle.RetryCancel Or MsgBoxStyle.Critical, My.Resources.NonValidoErrore)
 
                                 ' Cancel drops the edit and restores the previous value. Any other
                                 ' answer keeps the focus in the cell until a valid number is

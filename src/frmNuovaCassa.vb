@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Public Class frmNuovaCassa
 
     Private Sub btnCreare_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreare.Click
-        Dim mass As New Model
+        Dim db As New Model
         ' SelectedValue comes from the untyped "Mese" column and is converted here. If no month is
         ' selected it becomes 0, and no cash is made.
         Dim mese As Integer = CType(cmbMese.SelectedValue, Integer)
@@ -20,13 +20,13 @@ Public Class frmNuovaCassa
         p = New OleDbParameter
         p.ParameterName = "@p1"
         p.Value = mese
-        mass.params.Add(p)
+        db.params.Add(p)
         p = New OleDbParameter
         p.ParameterName = "@p2"
         p.Value = anno
-        mass.params.Add(p)
+        db.params.Add(p)
         Dim dt As DataTable
-        dt = mass.query(sql)
+        dt = db.query(sql)
         If dt.Rows.Count > 0 Then
             'Esiste gia almeno una cassa in quel periodo, in ogni caso vado ad eliminarle
             Dim dr As DataRow
@@ -34,20 +34,20 @@ Public Class frmNuovaCassa
             ' still stops the method after earlier rows are gone.
             For Each dr In dt.Rows
                 sql = "SELECT * FROM tbl_StatoDiCassa WHERE [ID Giorni] = " & dr(0)
-                Dim dt2 As DataTable = mass.query(sql)
+                Dim dt2 As DataTable = db.query(sql)
                 If dt2.Rows.Count > 0 Then
                     MsgBox(My.Resources.frmNCassa001, MsgBoxStyle.Critical, My.Resources.frmNCassa002)
                     ' A period that already has a cash state is never replaced. The form stays
                     ' open because Me.Close is skipped.
                     Exit Sub
                 Else
-                    mass.exec("DELETE * FROM tbl_Giorni WHERE [ID Giorni] = " & dr(0))
+                    db.exec("DELETE * FROM tbl_Giorni WHERE [ID Giorni] = " & dr(0))
                 End If
             Next
         End If
         'Se non ci sono casse per quel periodo allora ne creo una nuova entry vuota
         sql = "SELECT MAX([ID Giorni]) FROM tbl_Giorni"
-        dt = mass.query(sql)
+        dt = db.query(sql)
         Dim idgiorni As Long
         If dt.Rows.Count > 0 AndAlso Not IsDBNull(dt.Rows(0).Item(0)) Then
             ' The new ID is the table maximum plus one, e.g. 41 gives 42. An empty table gives 1.
@@ -60,21 +60,21 @@ Public Class frmNuovaCassa
                 "(@pID, @pMese, @pAnno, @pFlag)"
         p = New OleDbParameter("@pID", OleDbType.Integer)
         p.Value = idgiorni
-        mass.params.Add(p)
+        db.params.Add(p)
         p = New OleDbParameter("@pMese", OleDbType.Integer)
         p.Value = mese
-        mass.params.Add(p)
+        db.params.Add(p)
         p = New OleDbParameter("@pAnno", OleDbType.Integer)
         p.Value = anno
-        mass.params.Add(p)
+        db.params.Add(p)
         p = New OleDbParameter("@pFlag", OleDbType.Boolean)
         p.Value = False
-        mass.params.Add(p)
-        mass.exec(sql)
+        db.params.Add(p)
+        db.exec(sql)
 
         'Aggiungo alla tabella tbl_StatoDiCassa la prima entry parziale basandoci sui campi della tabella
         'e facendo riferimento alla tabella tbl_StatoDiCassa
-        Dim dta As DataTable = mass.getColumnNames("tbl_StatoDiCassa")
+        Dim dta As DataTable = db.getColumnNames("tbl_StatoDiCassa")
         Dim colname As String
         Dim coltype As OleDbType
         ' Everything from here is undone in the Catch. That includes the tbl_Giorni row inserted
@@ -113,10 +113,10 @@ Public Class frmNuovaCassa
             ' The newest cash state by [ID StatoCassa] is the one carried forward, whatever period
             ' it belongs to.
             sql = "SELECT TOP 1 " & sql & " FROM tbl_StatoDiCassa ORDER BY [ID StatoCassa] DESC"
-            Dim dt2 As DataTable = mass.query(sql)
+            Dim dt2 As DataTable = db.query(sql)
             If dt2.Rows.Count > 0 Then
                 'ci sono delle casse precedenti
-                Dim rowObbligazioni As DataRow = dt2.Rows(0)
+                Dim rowCassa As DataRow = dt2.Rows(0)
                 sql = ""
                 i = 0
                 For Each row As DataRow In dta.Rows
@@ -126,16 +126,16 @@ Public Class frmNuovaCassa
                     If colname = "ID Giorni" Then
                         p = New OleDbParameter("@value" & i, coltype)
                         p.Value = idgiorni
-                        mass.params.Add(p)
+                        db.params.Add(p)
 
                     ElseIf colname = "ID StatoCassa" Then
                         p = New OleDbParameter("@value" & i, coltype)
-                        p.Value = rowObbligazioni.Item(colname) + 1
-                        mass.params.Add(p)
+                        p.Value = rowCassa.Item(colname) + 1
+                        db.params.Add(p)
                     Else
                         p = New OleDbParameter("@value" & i, coltype)
-                        p.Value = rowObbligazioni.Item(colname)
-                        mass.params.Add(p)
+                        p.Value = rowCassa.Item(colname)
+                        db.params.Add(p)
                     End If
                     i += 1
                 Next
@@ -149,22 +149,22 @@ Public Class frmNuovaCassa
                     If colname = "ID Giorni" Then
                         p = New OleDbParameter("@value" & i, coltype)
                         p.Value = idgiorni
-                        mass.params.Add(p)
+                        db.params.Add(p)
                     ElseIf colname = "ID StatoCassa" Then
                         p = New OleDbParameter("@value" & i, coltype)
                         p.Value = 1
-                        mass.params.Add(p)
+                        db.params.Add(p)
                     Else
                         p = New OleDbParameter("@value" & i, coltype)
                         ' With no earlier state, WChar columns start as a single space and all
                         ' other columns start at 0.
                         p.Value = IIf(coltype = OleDbType.WChar, " ", 0)
-                        mass.params.Add(p)
+                        db.params.Add(p)
                     End If
                     i += 1
                 Next
             End If
-            mass.exec(sqlInsert)
+            db.exec(sqlInsert)
             'Aggiorno il binding source della cassa
             CType(Application.OpenForms("frmCassa"), frmCassa).setBindingPosition(idgiorni)
 
@@ -172,13 +172,13 @@ Public Class frmNuovaCassa
             'sulla scheda cassa precedente
             'Qui andiamo a prendere l'ultima cassa
             sql = "SELECT TOP 1 [ID Giorni] FROM tbl_Obbligazioni ORDER BY [ID Obbligazioni] DESC"
-            Dim dtObbligazioni As DataTable = mass.query(sql)
+            Dim dtObbligazioni As DataTable = db.query(sql)
             ' Clears the parameter list before the tbl_Obbligazioni inserts add their own five
             ' parameters.
-            mass.params.Clear()
+            db.params.Clear()
             If dtObbligazioni.Rows.Count > 0 Then
                 Dim idgiorniObbligazioni As Integer = dtObbligazioni.Rows(0).Item(0)
-                Dim dtObbligazioniGiorni As DataTable = mass.query(String.Format("SELECT [Descrizione Dare], [Importo Dare], [Descrizione Avere], [Importo Avere] FROM tbl_Obbligazioni WHERE [ID Giorni] = {0}", idgiorniObbligazioni))
+                Dim dtObbligazioniGiorni As DataTable = db.query(String.Format("SELECT [Descrizione Dare], [Importo Dare], [Descrizione Avere], [Importo Avere] FROM tbl_Obbligazioni WHERE [ID Giorni] = {0}", idgiorniObbligazioni))
                 If dtObbligazioniGiorni.Rows.Count > 0 Then
                     Dim row As DataRow
                     For Each row In dtObbligazioniGiorni.Rows
@@ -187,20 +187,20 @@ Public Class frmNuovaCassa
                                 "(@ddare, @idare, @davere, @iavere, @idgiorni)"
                         p = New OleDbParameter("@ddare", OleDbType.VarChar)
                         p.Value = row.Item("Descrizione Dare")
-                        mass.params.Add(p)
+                        db.params.Add(p)
                         p = New OleDbParameter("@idare", OleDbType.Double)
                         p.Value = row.Item("Importo Dare")
-                        mass.params.Add(p)
+                        db.params.Add(p)
                         p = New OleDbParameter("@davere", OleDbType.VarChar)
                         p.Value = row.Item("Descrizione Avere")
-                        mass.params.Add(p)
+                        db.params.Add(p)
                         p = New OleDbParameter("@iavere", OleDbType.Double)
                         p.Value = row.Item("Importo Avere")
-                        mass.params.Add(p)
+                        db.params.Add(p)
                         p = New OleDbParameter("@idgiorni", OleDbType.Integer)
                         p.Value = idgiorni
-                        mass.params.Add(p)
-                        mass.exec(sql)
+                        db.params.Add(p)
+                        db.exec(sql)
                     Next
                 End If
             Else
@@ -210,30 +210,30 @@ Public Class frmNuovaCassa
                                 "(@ddare, @idare, @davere, @iavere, @idgiorni)"
                 p = New OleDbParameter("@ddare", OleDbType.VarChar)
                 p.Value = " "
-                mass.params.Add(p)
+                db.params.Add(p)
                 p = New OleDbParameter("@idare", OleDbType.Double)
                 p.Value = 0
-                mass.params.Add(p)
+                db.params.Add(p)
                 p = New OleDbParameter("@davere", OleDbType.VarChar)
                 p.Value = " "
-                mass.params.Add(p)
+                db.params.Add(p)
                 p = New OleDbParameter("@iavere", OleDbType.Double)
                 p.Value = 0
-                mass.params.Add(p)
+                db.params.Add(p)
                 p = New OleDbParameter("@idgiorni", OleDbType.Integer)
                 p.Value = idgiorni
-                mass.params.Add(p)
-                mass.exec(sql)
+                db.params.Add(p)
+                db.exec(sql)
             End If
             MsgBox("La cassa è stata creata con successo", MsgBoxStyle.Information, "Cassa creata")
         Catch ex As Exception
             'annullo tutte le modifiche
             sql = "DELETE * FROM tbl_Giorni WHERE [ID Giorni] = " & idgiorni
-            mass.exec(sql)
+            db.exec(sql)
             sql = "DELETE * FROM tbl_Obbligazioni WHERE [ID Giorni] = " & idgiorni
-            mass.exec(sql)
+            db.exec(sql)
             sql = "DELETE * FROM tbl_StatoDiCassa WHERE [ID Giorni] = " & idgiorni
-            mass.exec(sql)
+            db.exec(sql)
             MsgBox(My.Resources.frmNCassa003 & vbNewLine & ex.Message, MsgBoxStyle.Critical, My.Resources.frmNCassa004)
         Finally
 

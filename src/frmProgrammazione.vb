@@ -21,9 +21,8 @@ Public Class frmProgrammazione
     End Sub
 
 
-    Private Sub dgvDati_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles dgvIntroiti.DataError
+    Private Sub dgvIntroiti_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles dgvIntroiti.DataError
         MsgBox(My.Resources.NonValidoInformazioneInserita, MsgBoxStyle.Critical, My.Resources.NonValidoErrore)
-        e.ToString()
         MsgBox(e.Exception.Message)
 
         ' Keeps the cell in edit so the bad value is not committed.
@@ -69,53 +68,53 @@ Public Class frmProgrammazione
 
         ' Every column exists twice, once per grid, because one DataGridViewColumn cannot belong
         ' to two grids. Cells are addressed by these names elsewhere.
-        Dim dgvextId As New DataGridViewTextBoxColumn()
-        With dgvextId
+        Dim dgvIdInt As New DataGridViewTextBoxColumn()
+        With dgvIdInt
             .Visible = False
             .DataPropertyName = "id"
             .Name = "id"
         End With
-        dgvextId.Visible = False
+        dgvIdInt.Visible = False
 
-        Dim dgvSubId As New DataGridViewTextBoxColumn()
-        With dgvSubId
+        Dim dgvIdEsi As New DataGridViewTextBoxColumn()
+        With dgvIdEsi
             .Visible = False
             .DataPropertyName = "id"
             .Name = "id"
         End With
-        dgvSubId.Visible = False
+        dgvIdEsi.Visible = False
 
-        Dim dgvextAnno As New DataGridViewTextBoxColumn()
-        With dgvextAnno
+        Dim dgvAnnoInt As New DataGridViewTextBoxColumn()
+        With dgvAnnoInt
             .Visible = False
             .DataPropertyName = "anno"
             .Name = "anno"
         End With
-        dgvextAnno.Visible = False
+        dgvAnnoInt.Visible = False
 
-        Dim dgvextAnno2 As New DataGridViewTextBoxColumn()
-        With dgvextAnno2
+        Dim dgvAnnoEsi As New DataGridViewTextBoxColumn()
+        With dgvAnnoEsi
             .Visible = False
             .DataPropertyName = "anno"
             .Name = "anno"
         End With
-        dgvextAnno2.Visible = False
+        dgvAnnoEsi.Visible = False
 
-        Dim dgvextTipo As New DataGridViewTextBoxColumn()
-        With dgvextTipo
+        Dim dgvTipoInt As New DataGridViewTextBoxColumn()
+        With dgvTipoInt
             .Visible = False
             .DataPropertyName = "tipo"
             .Name = "tipo"
         End With
-        dgvextTipo.Visible = False
+        dgvTipoInt.Visible = False
 
-        Dim dgvPTipo As New DataGridViewTextBoxColumn()
-        With dgvPTipo
+        Dim dgvTipoEsi As New DataGridViewTextBoxColumn()
+        With dgvTipoEsi
             .Visible = False
             .DataPropertyName = "tipo"
             .Name = "tipo"
         End With
-        dgvPTipo.Visible = False
+        dgvTipoEsi.Visible = False
 
         Dim db As New Model()
 
@@ -187,10 +186,10 @@ Public Class frmProgrammazione
         End With
 
         dgvIntroiti.Columns.AddRange(New DataGridViewColumn() _
-            {dgvextId, dgvextTipo, dgvVociInt, dgvextAnno, dgvImportoInt})
+            {dgvIdInt, dgvTipoInt, dgvVociInt, dgvAnnoInt, dgvImportoInt})
 
         dgvEsiti.Columns.AddRange(New DataGridViewColumn() _
-            {dgvSubId, dgvPTipo, dgvVociEsi, dgvextAnno2, dgvImportoEsi})
+            {dgvIdEsi, dgvTipoEsi, dgvVociEsi, dgvAnnoEsi, dgvImportoEsi})
 
     End Sub
 
@@ -249,8 +248,6 @@ Public Class frmProgrammazione
 
 
     Private Sub dgvEsiti_RowValidated(sender As Object, e As DataGridViewCellEventArgs) Handles dgvEsiti.RowValidated
-        Dim cmd As System.Data.OleDb.OleDbCommand
-        Dim nr As Object
         Dim dt As DataTable = ds.Tables("tblprogE").GetChanges(DataRowState.Added)
         Dim dtUpd As DataTable = ds.Tables("tblprogE").GetChanges(DataRowState.Modified)
         Dim dtDel As DataTable = ds.Tables("tblprogE").GetChanges(DataRowState.Deleted)
@@ -272,9 +269,7 @@ Public Class frmProgrammazione
         End Try
     End Sub
 
-    Private Sub dgvDati_RowValidated(sender As Object, e As DataGridViewCellEventArgs) Handles dgvIntroiti.RowValidated
-        Dim cmd As System.Data.OleDb.OleDbCommand
-        Dim nr As Object
+    Private Sub dgvIntroiti_RowValidated(sender As Object, e As DataGridViewCellEventArgs) Handles dgvIntroiti.RowValidated
         Dim dt As DataTable = ds.Tables("tblprogI").GetChanges(DataRowState.Added)
         Dim dtUpd As DataTable = ds.Tables("tblprogI").GetChanges(DataRowState.Modified)
         Dim dtDel As DataTable = ds.Tables("tblprogI").GetChanges(DataRowState.Deleted)

@@ -148,8 +148,8 @@ Public Class frmProgrammed
         AddHandler dgvI.EditingControlShowing, Sub(sender As Object, e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) dgvR_EditingControlShowing(sender, e, voci_introiti)
         AddHandler dgvE.EditingControlShowing, Sub(sender As Object, e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) dgvR_EditingControlShowing(sender, e, voci_esiti)
 
-        AddHandler dgvI.DataError, AddressOf DataGridView1_DataError
-        AddHandler dgvE.DataError, AddressOf DataGridView2_DataError
+        AddHandler dgvI.DataError, AddressOf dgvI_DataError
+        AddHandler dgvE.DataError, AddressOf dgvE_DataError
     End Sub
 
 
@@ -157,22 +157,20 @@ Public Class frmProgrammed
     ''' Saves only the grids of the selected tab; other tabs keep their pending changes.
     ''' </summary>
     Private Sub btnSave_Click(sender As Object, e As EventArgs)
-        Dim a As TabPage = TabControl1.SelectedTab
-        Dim a1 As Control = a.Controls(0)
-        Dim a2 As SplitContainer = a1
-        Dim dgvI As DataGridView = a2.Panel1.Controls(0).Controls(0)
-        Dim dgvE As DataGridView = a2.Panel2.Controls(0).Controls(0)
+        Dim sp As SplitContainer = TabControl1.SelectedTab.Controls(0)
+        Dim dgvI As DataGridView = sp.Panel1.Controls(0).Controls(0)
+        Dim dgvE As DataGridView = sp.Panel2.Controls(0).Controls(0)
 
         updateGrid(dgvI.DataSource, dgvI)
         updateGrid(dgvE.DataSource, dgvE)
     End Sub
 
-    Private Sub DataGridView1_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs)
+    Private Sub dgvI_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs)
         MessageBox.Show(String.Format("Row {0}," & vbCrLf _
             & "column {1} contains invalid data.", e.RowIndex + 1, e.ColumnIndex))
     End Sub
 
-    Private Sub DataGridView2_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs)
+    Private Sub dgvE_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs)
         MessageBox.Show(String.Format("Row {0}," & vbCrLf _
             & "column {1} contains invalid data.", e.RowIndex + 1, e.ColumnIndex))
     End Sub

@@ -41,8 +41,8 @@ Public Class frmRiConProg
         nProg.params.Add(New OleDbParameter("@lang", OleDbType.VarChar) With {.Value = If(lang, "")})
         Dim voci_esiti As DataTable = nProg.query("SELECT TAB_voci_info.VOC_sottovoce, TAB_voci.VOC_estint, TAB_voci_info.VOC_descrizione FROM (TAB_voci INNER JOIN TAB_voci_info ON TAB_voci.VOC_codice = TAB_voci_info.VOC_codice) WHERE (TAB_voci_info.VOC_sottovoce <> 0) AND (TAB_voci_info.VOC_lang = @lang) AND (TAB_voci.VOC_tipo = 'E') ORDER BY TAB_voci_info.VOC_descrizione")
 
-        AddHandler ddi.EditingControlShowing, Sub(sender As Object, e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) dde_EditingControlShowing(sender, e, voci_introiti)
-        AddHandler dde.EditingControlShowing, Sub(sender As Object, e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) dde_EditingControlShowing(sender, e, voci_esiti)
+        AddHandler ddi.EditingControlShowing, Sub(sender As Object, e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) dgvR_EditingControlShowing(sender, e, voci_introiti)
+        AddHandler dde.EditingControlShowing, Sub(sender As Object, e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) dgvR_EditingControlShowing(sender, e, voci_esiti)
 
         Common.tailorDataGrid(ddi, True, True)
         Common.tailorDataGrid(dde, True, True)
@@ -78,9 +78,9 @@ Public Class frmRiConProg
         Me.pnlMain.Controls.Add(sp)
     End Sub
 
-    Private Sub dde_EditingControlShowing(ByVal sender As Object, _
-                                         ByVal e As DataGridViewEditingControlShowingEventArgs, _
-                                         ByVal dt As DataTable)
+    Private Sub dgvR_EditingControlShowing(ByVal sender As Object, _
+                                          ByVal e As DataGridViewEditingControlShowingEventArgs, _
+                                          ByVal dt As DataTable)
         If TypeOf e.Control Is DataGridViewComboBoxEditingControl Then
             Try
                 Dim c As DataGridViewComboBoxEditingControl = e.Control

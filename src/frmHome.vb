@@ -11,7 +11,7 @@ Public Class frmHome
         openFormIntroiti()
     End Sub
 
-    Private Sub frmHome_GotFocus(sender As Object, e As EventArgs) Handles Me.Enter
+    Private Sub frmHome_Enter(sender As Object, e As EventArgs) Handles Me.Enter
         Me.WindowState = FormWindowState.Maximized
     End Sub
 
@@ -38,11 +38,11 @@ Public Class frmHome
 
     Public Sub loadFileDati()
 
-        Dim File1o As New OpenFileDialog
+        Dim ofd As New OpenFileDialog
         Dim mdl As New Model
         Try
 
-            With File1o
+            With ofd
 
                 .InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
 
@@ -54,7 +54,7 @@ Public Class frmHome
 
 
             End With
-            Dim fd As String = File1o.FileName
+            Dim fd As String = ofd.FileName
 
             lblFileDatiInfo.Text = My.Resources.frmHome012
             mdl.setFileDati(fd)

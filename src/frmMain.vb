@@ -36,10 +36,10 @@ Public Class frmMain
             ' A control on the "Open Forms" list is made to check if the
             ' frmHelp form is already open. If so the form is only
             ' activated (selected) in case it is hidden by other windows.
-            For Each frmNuovo As Form In Application.OpenForms
+            For Each frm As Form In Application.OpenForms
                 ' This match works only because every frmHelp is given this exact name below.
-                If frmNuovo.Name = "frmHelp" Then
-                    frmNuovo.Activate()
+                If frm.Name = "frmHelp" Then
+                    frm.Activate()
                     Exit Sub
                 End If
             Next

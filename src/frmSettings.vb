@@ -1,9 +1,6 @@
 Public Class frmSettings
 
-    ''' <summary>
-    ''' Runs on this form's Load through Handles, whatever the method name.
-    ''' </summary>
-    Private Sub frmHome_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmSettings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
 
     End Sub

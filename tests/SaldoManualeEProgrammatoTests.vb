@@ -1,7 +1,7 @@
 ''' <summary>
 ''' frmSaldoManuale, frmRiConProg and frmProgrammed on an upgraded data file.
 ''' </summary>
-Public Class OrphanFormsTests
+Public Class SaldoManualeEProgrammatoTests
 
     ''' <summary>
     ''' Types value into the cell as a user does, then moves to another row, which commits the row.

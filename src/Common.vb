@@ -151,9 +151,13 @@ Module Funzioni
                         nProg.params.Add(New OleDbParameter("@id", OleDbType.Integer) With {.Value = dr("id", DataRowVersion.Original)})
                 End Select
                 If updateSql <> "" Then nProg.exec(updateSql)
+                ' A new row takes the key the data file gave it, so a later edit updates it by id.
+                If dr.RowState = DataRowState.Added AndAlso nProg.ex = "" Then dr!id = nProg.lastID
             Next
 
             nProg.exec("COMMIT")
+            ' The rows are stored: the next save sends only what changes after this one.
+            DT.AcceptChanges()
         End If
     End Sub
 

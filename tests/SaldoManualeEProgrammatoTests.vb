@@ -101,11 +101,15 @@ Public Class SaldoManualeEProgrammatoTests
                 GetType(DataGridView).GetMethod("OnRowValidating", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(g, {New DataGridViewCellCancelEventArgs(0, n)})
                 Vai(g, 0)
                 CType(page.Controls(1), Button).PerformClick()
+                ' Saved again after an edit, the line is updated, not stored a second time.
+                Scrivi(g, n, "importo", "40")
+                Vai(g, 0)
+                CType(page.Controls(1), Button).PerformClick()
                 Assert.AreEqual(0, d.Messages.Count, String.Join(vbLf, d.Messages))
             End Using
         End Using
         Dim dt As DataTable = m.query("SELECT anno, tipo, voce, importo FROM tblProgrammazione ORDER BY id")
-        Assert.AreEqual("2016 I 61 50|2016 E 13 100|2016 I 74 25", String.Join("|", dt.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))))
+        Assert.AreEqual("2016 I 61 50|2016 E 13 100|2016 I 74 40", String.Join("|", dt.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))))
     End Sub
 
     <Test>
